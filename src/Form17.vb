@@ -1,0 +1,144 @@
+Imports System.IO
+Imports System.Net
+Public Class Form17
+
+    Public adjustedSunrise As Date
+    Public adjustedSunset As Date
+
+    Private Sub Form17_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Ten seconds, long enough to read the coordinate tooltips.
+        ToolTip1.AutoPopDelay = 10000
+
+    End Sub
+
+    Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
+        If tboxLat.Text = "" Or tboxLong.Text = "" Then
+            Dim answer As System.Windows.Forms.DialogResult = MessageBox.Show(("Please enter valid geographic coordinates before continuing"), "SkyRoof", MessageBoxButtons.OKCancel, MessageBoxIcon.Information)
+            ' Only Cancel leaves the dialog. It saves the settings but skips Form1.CalcSunset. OK
+            ' returns to the dialog so coordinates can be entered.
+            If System.Windows.Forms.DialogResult.OK <> answer Then
+                Form15.UpdateDuskDawn()
+                My.Settings.Save()
+                Me.Visible = False
+            End If
+
+        Else
+            Form1.CalcSunset()
+            Form15.UpdateDuskDawn()
+            My.Settings.Save()
+            Me.Visible = False
+        End If
+
+
+    End Sub
+
+    Private Sub NmUpDnSunriseOffset_ValueChanged(sender As Object, e As System.EventArgs) Handles NmUpDnSunriseOffset.ValueChanged
+        Try
+            ' Midnight is taken to mean no sunrise has been calculated yet. The match is against
+            ' the short time text, so it depends on the current culture's time format.
+            If Not Form1.sunRise.ToShortTimeString = "12:00 AM" Then
+
+                ' The offset is whole minutes from -120 to 120. For example, 6:30 AM with -15
+                ' gives 6:15 AM. Passing through the short time string keeps only hours and
+                ' minutes.
+                adjustedSunrise = Form1.sunRise.AddMinutes(Convert.ToDouble(NmUpDnSunriseOffset.Value)).ToShortTimeString
+                lblSunrise.Text = adjustedSunrise.ToShortTimeString
+            End If
+
+        Catch ex As Exception
+            Form1.SubRoutineName = "NmUpDnSunriseOffset_ValueChanged"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+        End Try
+    End Sub
+
+
+    Private Sub NmUpDnSunsetOffset_ValueChanged(sender As Object, e As System.EventArgs) Handles NmUpDnSunsetOffset.ValueChanged
+        Try
+            If Not Form1.sunSet.ToShortTimeString = "12:00 AM" Then
+                adjustedSunset = Form1.sunSet.AddMinutes(Convert.ToDouble(NmUpDnSunsetOffset.Value)).ToShortTimeString
+                lblSunset.Text = adjustedSunset.ToShortTimeString
+            End If
+        Catch ex As Exception
+            Form1.SubRoutineName = "NmUpDnSunsetOffset_ValueChanged"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+        End Try
+    End Sub
+    Private Sub btnFetch_Click(sender As System.Object, e As System.EventArgs) Handles btnFetch.Click
+        Try
+            Dim LatLonFromIP As LatLon = GetLatLonFromIP()
+            ' On Nothing the text boxes keep their values, but sunset and dusk/dawn are still
+            ' recalculated.
+            If LatLonFromIP IsNot Nothing Then
+                tboxLat.Text = (LatLonFromIP.Latitud)
+                tboxLong.Text = (LatLonFromIP.Longitud)
+
+            End If
+            Form1.CalcSunset()
+            Form15.UpdateDuskDawn()
+        Catch ex As Exception
+            MessageBox.Show("Unable to retrieve coordinates at this time." & Chr(13) & Chr(10) & "Try again later.", "SkyRoof", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Returns Nothing on any network or parse failure, or when no "loc" line holds two numbers, so
+    ''' callers must test for Nothing.
+    ''' </summary>
+    Private Function GetLatLonFromIP() As LatLon
+        Dim myLatLonNullable As LatLon = Nothing
+
+        Try
+
+            Dim request As WebRequest = WebRequest.Create("http://ipinfo.io")
+            Using response As HttpWebResponse = request.GetResponse()
+                Using stream As Stream = response.GetResponseStream()
+                    Using oStreamReader As New StreamReader(stream)
+
+                        Dim linea As String
+                        Dim posicionSeparador As Integer
+                        Dim lx As String
+                        Do While oStreamReader.Peek() >= 0
+                            linea = oStreamReader.ReadLine().Trim()
+                            If linea.StartsWith("""loc") Then
+                                posicionSeparador = linea.IndexOf(":"c)
+                                If posicionSeparador >= 0 Then
+                                    lx = linea.Substring(posicionSeparador + 1).Replace("""", "").Trim()
+                                    If lx.Contains(",") Then
+                                        Dim array = lx.Split(","c)
+                                        If array.Length >= 2 Then
+                                            Dim latitud, longitud As Double?
+                                            If Double.TryParse(array(0), Nothing) Then latitud = CDbl(array(0))
+                                            If Double.TryParse(array(1), Nothing) Then longitud = CDbl(array(1))
+                                            If latitud IsNot Nothing AndAlso longitud IsNot Nothing Then
+                                                Dim okNew As LatLon = New LatLon()
+
+                                                okNew.Latitud = CType(latitud, Double)
+                                                okNew.Longitud = CType(longitud, Double)
+
+                                                myLatLonNullable = okNew
+                                            End If
+                                        End If
+                                    End If
+                                End If
+                                ' Stops at the first "loc" line, even when that line failed to
+                                ' parse.
+                                Exit Do
+                            End If
+                        Loop
+                    End Using
+                End Using
+            End Using
+        Catch ex As Exception
+            myLatLonNullable = Nothing
+        End Try
+
+        Return myLatLonNullable
+
+    End Function
+
+    Private Sub ckbxDst_Click(sender As System.Object, e As System.EventArgs) Handles ckbxDst.Click
+        Form1.CalcSunset()
+        Form15.UpdateDuskDawn()
+    End Sub
+End Class
