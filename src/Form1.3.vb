@@ -112,6 +112,7 @@ Partial Friend Class Form1
             ' ShutterStatus follows the ASCOM ShutterState numbering: 0 open, 1 closed, 2 opening,
             ' 3 closing, 4 error, which this form shows as Stopped.
             roofPosition = myDome.ShutterStatus
+            RoofStatus = roofPosition
             ' Reached only when the driver answered, so failures must be consecutive to reach the
             ' reconnect limit.
             driverCheckCount = 0

@@ -126,11 +126,11 @@ Partial Public Class Form2
     ''' </summary>
     Public Sub CarrierLookup()
         If carrierName = "AT&T" Then cellCarrierTemp = "txt.att.net"
-        If carrierName = "Bell" Then cellCarrierTemp = "txt.bellmobility.ca"
-        If carrierName = "Boost" Then cellCarrierTemp = "myboostmobile.com"
+        If carrierName = "Bell Canada" Then cellCarrierTemp = "txt.bellmobility.ca"
+        If carrierName = "Boost Mobile" Then cellCarrierTemp = "myboostmobile.com"
         If carrierName = "Cricket" Then cellCarrierTemp = "mms.cricketwireless.net"
         If carrierName = "C-Spire" Then cellCarrierTemp = "cspire1.com"
-        If carrierName = "Metro" Then cellCarrierTemp = "mymetropcs.com"
+        If carrierName = "MetroPCS" Then cellCarrierTemp = "mymetropcs.com"
         If carrierName = "Nextel" Then cellCarrierTemp = "messaging.nextel.com"
         If carrierName = "Rogers" Then cellCarrierTemp = "pcs.rogers.com"
         If carrierName = "Sprint" Then cellCarrierTemp = "messaging.sprintpcs.com"
@@ -138,17 +138,17 @@ Partial Public Class Form2
         If carrierName = "Telekom" Then cellCarrierTemp = "tmomail.net"
         If carrierName = "Telus" Then cellCarrierTemp = "msg.telus.com"
         If carrierName = "Tracfone" Then cellCarrierTemp = "txt.att.net"
-        If carrierName = "U.S.Cellular" Then cellCarrierTemp = "email.uscc.net"
+        If carrierName = "U.S. Cellular" Then cellCarrierTemp = "email.uscc.net"
         If carrierName = "Verizon" Then cellCarrierTemp = "vtext.com"
         If carrierName = "Virgin" Then cellCarrierTemp = "vmobl.com"
         If carrierName = "Vodafone" Then cellCarrierTemp = "vodafone-sms.de"
-        If carrierName = "Xfinity" Then cellCarrierTemp = "vtext.com"
+        If carrierName = "Xfinity Mobile" Then cellCarrierTemp = "vtext.com"
         If carrierName = "Not Listed" Then cellCarrierTemp = Form4.tboxNotListed.Text
     End Sub
     ''' <summary>
     ''' Runs on the worker thread. Only CheckBoxSMS decides whether anything is sent.
     ''' </summary>
-    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         If CheckBoxSMS.Checked = True Then
             Sendmessage()
         End If
@@ -224,7 +224,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Test sends report through Form9. A failed live send shows a banner on Form1 and sets er11.
     ''' </summary>
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         If Form4.testmessage And messageSuccess Then
             Form9.lblMessage.Text = "Message sent successfully."
             Form9.Visible = True
@@ -245,25 +245,25 @@ Partial Public Class Form2
         ' Cleared so the next non-test send reports to Form1 instead of Form9.
         Form4.testmessage = False
     End Sub
-    Private Sub TimerSMSError_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerSMSError_Tick(sender As Object, e As EventArgs) Handles TimerSMSError.Tick
         TimerSMSError.Enabled = False
         Form1.er11 = False
         Form1.lblMessage.Text = ""
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Form4.Visible = True
     End Sub
 
     ''' <summary>
     ''' Sending needs an account name, so the credentials form is shown when it is empty.
     ''' </summary>
-    Private Sub CheckBoxSMS_Click(sender As Object, e As EventArgs)
+    Private Sub CheckBoxSMS_Click(sender As Object, e As EventArgs) Handles CheckBoxSMS.Click
         If Form4.TextBoxEmail.Text = "" Then
             MessageBox.Show("Please enter text messaging credentials.", "SkyRoof", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Form4.Visible = True
         End If
     End Sub
-    Private Sub OpenScriptBtn_Click(sender As Object, e As EventArgs)
+    Private Sub OpenScriptBtn_Click(sender As Object, e As EventArgs) Handles OpenScriptBtn.Click
         OpenRoofScriptDialog.Title = "Select a script or executable file to launch when roof 'Open' command is issued."
         ' FileName is cleared first, so cancelling the dialog leaves it empty and removes the
         ' stored script.
@@ -273,23 +273,23 @@ Partial Public Class Form2
         OpenScriptTextbox.Text = OpenRoofScriptFilename
     End Sub
 
-    Private Sub CloseScriptBtn_Click(sender As Object, e As EventArgs)
+    Private Sub CloseScriptBtn_Click(sender As Object, e As EventArgs) Handles CloseScriptBtn.Click
         CloseRoofScriptDialog.Title = "Select a script or executable file to launch when roof 'Close' command is issued."
         CloseRoofScriptDialog.FileName = ""
         CloseRoofScriptDialog.ShowDialog()
         CloseRoofScriptFilename = CloseRoofScriptDialog.FileName
         CloseScriptTextbox.Text = CloseRoofScriptFilename
     End Sub
-    Private Sub OpenScriptTextbox_MouseHover(sender As Object, e As EventArgs)
+    Private Sub OpenScriptTextbox_MouseHover(sender As Object, e As EventArgs) Handles OpenScriptTextbox.MouseHover
         ' The tooltip shows the full stored filename after 50 ms.
         ToolTip1.InitialDelay = 50
         ToolTip1.SetToolTip(OpenScriptTextbox, OpenRoofScriptFilename)
     End Sub
-    Private Sub CloseScriptTextbox_MouseHover(sender As Object, e As EventArgs)
+    Private Sub CloseScriptTextbox_MouseHover(sender As Object, e As EventArgs) Handles CloseScriptTextbox.MouseHover
         ToolTip1.InitialDelay = 50
         ToolTip1.SetToolTip(CloseScriptTextbox, CloseRoofScriptFilename)
     End Sub
-    Private Sub failureCkbx_Click(sender As Object, e As EventArgs)
+    Private Sub failureCkbx_Click(sender As Object, e As EventArgs) Handles failureCkbx.Click
         ' Unchecking also hides Form3 and stops TimerRoofClose.
         If failureCkbx.Checked Then
             hdwrColor = Color.LimeGreen
@@ -301,13 +301,13 @@ Partial Public Class Form2
             Me.Refresh()
         End If
     End Sub
-    Private Sub btnCalibrate_Click(sender As Object, e As EventArgs)
+    Private Sub btnCalibrate_Click(sender As Object, e As EventArgs) Handles btnCalibrate.Click
         ' Clearing travelTime and notFirstRun makes Form1 measure the roof travel again.
         Form1.notFirstRun = False
         Form1.travelTime = 0
         Form1.lblBckgrd.Visible = False
     End Sub
-    Private Sub ckbxGraphic_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ckbxGraphic_CheckedChanged(sender As Object, e As EventArgs) Handles ckbxGraphic.CheckedChanged
         If sender.checked Then
             Form1.lblBckgrd.Visible = True
             Form1.lblTravel.Visible = True
@@ -318,7 +318,7 @@ Partial Public Class Form2
             Form1.TimerRoofMotion.Interval = 360000
         End If
     End Sub
-    Private Sub numUpDnWxokay_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub numUpDnWxokay_ValueChanged(sender As Object, e As EventArgs) Handles numUpDnWxokay.ValueChanged
         Try
             ' The control is in minutes and Timer.Interval is in milliseconds, so 5 minutes gives
             ' 300000. A value of 0 makes Interval raise; that is caught here, and the previous
@@ -328,7 +328,7 @@ Partial Public Class Form2
 
         End Try
     End Sub
-    Private Sub btnColor_Click(sender As Object, e As EventArgs)
+    Private Sub btnColor_Click(sender As Object, e As EventArgs) Handles btnColor.Click
         ' Opens the dialog on the saved colour when one exists.
         If Not My.Settings.backColor.IsEmpty Then
             ColorDialog1.Color = My.Settings.backColor

@@ -49,7 +49,7 @@ Partial Public Class Form2
             End If
         End Try
     End Sub
-    Private Sub internetckbx_Click(sender As Object, e As EventArgs)
+    Private Sub internetckbx_Click(sender As Object, e As EventArgs) Handles internetckbx.Click
         Try
             If internetckbx.Checked = True Then
                 ' Pings once at once, then every 60 s; at that interval the fifth failure comes at
@@ -66,7 +66,7 @@ Partial Public Class Form2
 
         End Try
     End Sub
-    Private Sub btnOpenPath_MouseHover(sender As Object, e As EventArgs)
+    Private Sub btnOpenPath_MouseHover(sender As Object, e As EventArgs) Handles btnOpenPath.MouseHover
         If Form1.PathString = "" Then
             ToolTip1.Show("Choose path to weather data (Clarity, WeatherData, etc.) file.", Me.btnOpenPath)
         Else
@@ -93,7 +93,7 @@ Partial Public Class Form2
             Me.NumericUpDownBrightness.Enabled = True
         End If
     End Sub
-    Private Sub btnSRO_Click(sender As Object, e As EventArgs)
+    Private Sub btnSRO_Click(sender As Object, e As EventArgs) Handles btnSRO.Click
         OpenSROsfd()
 
     End Sub
@@ -116,7 +116,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub SaveFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub SaveFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         SROpath = SaveFileDialog1.FileName
         My.Settings.SROpath_ = SROpath
         ' 10000 ms means one roof file write every 10 seconds.
@@ -124,7 +124,7 @@ Partial Public Class Form2
         TimerSROroof.Enabled = True
     End Sub
 
-    Private Sub ckbxSRO_Click(sender As Object, e As EventArgs)
+    Private Sub ckbxSRO_Click(sender As Object, e As EventArgs) Handles ckbxSRO.Click
         If ckbxSRO.Checked = True Then
 
             'if no SRO path is set, ask user to set it
@@ -145,7 +145,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub TimerSROroof_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerSROroof_Tick(sender As Object, e As EventArgs) Handles TimerSROroof.Tick
         'write the roof file, every 10 sec
         If My.Settings.SROpath_ = "" Then
             MessageBox.Show("Choose a path to save the SRO roof file.", "SkyRoof", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -204,24 +204,24 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub TimerRetry_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerRetry_Tick(sender As Object, e As EventArgs) Handles TimerRetry.Tick
         ' Disabled first so each retry runs only once.
         TimerRetry.Enabled = False
         writeSROfile()
     End Sub
 
-    Private Sub TimerRfColor_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerRfColor_Tick(sender As Object, e As EventArgs) Handles TimerRfColor.Tick
         ' One-shot: ends the light blue flash.
         TimerRfColor.Enabled = False
         rfColor = Color.LimeGreen
         Me.Refresh() 'Roof status control
     End Sub
 
-    Private Sub btnSRO_MouseHover(sender As Object, e As EventArgs)
+    Private Sub btnSRO_MouseHover(sender As Object, e As EventArgs) Handles btnSRO.MouseHover
         ToolTip1.SetToolTip(btnSRO, SROpath)
     End Sub
 
-    Private Sub btnSetSchedule_Click(sender As Object, e As EventArgs)
+    Private Sub btnSetSchedule_Click(sender As Object, e As EventArgs) Handles btnSetSchedule.Click
         Try
             ' Errors loading the saved times are ignored, for example a value outside the picker's
             ' allowed range, and the schedule form still opens.
@@ -251,7 +251,7 @@ Partial Public Class Form2
         End Try
     End Sub
 
-    Private Sub CheckBoxDaylightReOpen_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxDaylightReOpen_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxDaylightReOpen.CheckedChanged
         'Toggle CheckBoxTooLight setting
         If sender.checked Then
             Me.CheckBoxTooLight.Checked = False
@@ -263,7 +263,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub CheckBoxTooLight_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxTooLight_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxTooLight.CheckedChanged
         'toggle CheckBoxDaylightReOpen setting
         If sender.checked Then
             Me.CheckBoxDaylightReOpen.Checked = False
@@ -275,16 +275,179 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub CheckBoxTooWet_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBoxTooWet_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxTooWet.CheckedChanged
 
     End Sub
 
-    Private Sub lblConnect_MouseHover(sender As Object, e As EventArgs)
+    Private Sub lblConnect_MouseHover(sender As Object, e As EventArgs) Handles lblConnect.MouseHover
         ToolTip1.Show(Me.lblConnect.Text, Me.lblConnect)
     End Sub
 
-    Private Sub lblconnectScope_MouseHover(sender As Object, e As EventArgs)
+    Private Sub lblconnectScope_MouseHover(sender As Object, e As EventArgs) Handles lblconnectScope.MouseHover
         ToolTip1.Show(Me.lblconnectScope.Text, Me.lblconnectScope)
+    End Sub
+
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If failureCkbx.Checked Then hdwrColor = Color.LimeGreen Else hdwrColor = Color.Silver
+        If internetckbx.Checked Then dotColor = Color.LimeGreen Else dotColor = Color.Silver
+        If ckbxSRO.Checked Then rfColor = Color.LimeGreen Else rfColor = Color.Silver
+        If rbtnFarenheit.Checked Then LblTempScale.Text = "°F" Else LblTempScale.Text = "°C"
+        SROpath = My.Settings.SROpath_
+        duskDawnState()
+    End Sub
+
+    Private Sub btnSaveExit_Click(sender As Object, e As EventArgs) Handles btnSaveExit.Click
+        My.Settings.Save()
+        Me.Visible = False
+    End Sub
+
+    Private Sub btnOpenPath_Click(sender As Object, e As EventArgs) Handles btnOpenPath.Click
+        OpenFileDialog1.Title = "Choose the weather data file"
+        If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Form1.PathString = OpenFileDialog1.FileName
+            My.Settings.PathString = Form1.PathString
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Status dots: a small circle in each status colour right of its "Status:" label.
+    ''' </summary>
+    Private Sub GroupBox4_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox4.Paint
+        e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        Using brush As New SolidBrush(hdwrColor)
+            e.Graphics.FillEllipse(brush, Label9.Right + 2, Label9.Top, 12, 12)
+        End Using
+        Using brush As New SolidBrush(dotColor)
+            e.Graphics.FillEllipse(brush, Label7.Right + 2, Label7.Top, 12, 12)
+        End Using
+    End Sub
+
+    Private Sub GroupBox8_Paint(sender As Object, e As PaintEventArgs) Handles GroupBox8.Paint
+        e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+        Using brush As New SolidBrush(rfColor)
+            e.Graphics.FillEllipse(brush, Label16.Right + 2, Label16.Top, 12, 12)
+        End Using
+    End Sub
+
+    Private Sub btnChooseAscom_Click(sender As Object, e As EventArgs) Handles btnChooseAscom.Click
+        Try
+            Dim driverId As String = ASCOM.DriverAccess.Dome.Choose(Form1.domeDriverName)
+            If driverId <> "" Then
+                Form1.domeDriverName = driverId
+                My.Settings.DomeDriver = driverId
+                lblConnect.Text = driverId
+            End If
+        Catch ex As Exception
+            Form1.SubRoutineName = "btnChooseAscom"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Connects the chosen dome driver, or disconnects it when connected. Form1 calls it at start
+    ''' when Auto connect is checked.
+    ''' </summary>
+    Friend Sub btnConnectAscom_Click(sender As Object, e As EventArgs) Handles btnConnectAscom.Click
+        If domeConnectCount = 0 Then
+            Try
+                Form1.myDome = New ASCOM.DriverAccess.Dome(Form1.domeDriverName)
+                Form1.myDome.Connected = True
+                Form1.domeConnected = True
+                Form1.DomeName = Form1.myDome.Description
+                Form1.DomeDriverVersion = Form1.myDome.DriverVersion
+                If Form1.myDome.SupportedActions.Contains("firmware") Then firmVers = Form1.myDome.Action("firmware", "")
+                lblConnect.Text = Form1.domeDriverName
+                btnConnectAscom.Text = "Disconnect"
+                domeConnectCount = 1
+                Form1.driverCheckCount = 0
+                Form1.TimerArduino.Enabled = True
+                Form1.timerClarity.Enabled = True
+            Catch ex As Exception
+                Form1.domeConnected = False
+                lblConnect.Text = "Not Connected"
+                Form1.SubRoutineName = "btnConnectAscom"
+                Form1.ErrorMessage = ex.Message
+                Form1.WriteErrorLog()
+            End Try
+        Else
+            Form1.TimerArduino.Enabled = False
+            Form1.timerClarity.Enabled = False
+            Form1.domeConnected = False
+            Try
+                Form1.myDome.Connected = False
+            Catch ex As Exception
+                Form1.SubRoutineName = "btnConnectAscom"
+                Form1.ErrorMessage = ex.Message
+                Form1.WriteErrorLog()
+            End Try
+            lblConnect.Text = "Not Connected"
+            btnConnectAscom.Text = "Connect"
+            domeConnectCount = 0
+        End If
+    End Sub
+
+    Private Sub btnMountChoose_Click(sender As Object, e As EventArgs) Handles btnMountChoose.Click
+        Try
+            Dim driverId As String = ASCOM.DriverAccess.Telescope.Choose(My.Settings.MountDriver)
+            If driverId <> "" Then
+                My.Settings.MountDriver = driverId
+                lblconnectScope.Text = driverId
+            End If
+        Catch ex As Exception
+            Form1.SubRoutineName = "btnMountChoose"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Connects the chosen mount driver, or disconnects it when connected.
+    ''' </summary>
+    Friend Sub btnMountConnect_Click(sender As Object, e As EventArgs) Handles btnMountConnect.Click
+        If mountConnectCount = 0 Then
+            Try
+                Form1.myScope = New ASCOM.DriverAccess.Telescope(My.Settings.MountDriver)
+                Form1.myScope.Connected = True
+                Form1.mountConnected = True
+                lblconnectScope.Text = My.Settings.MountDriver
+                btnMountConnect.Text = "Disconnect"
+                btnParkScope.Enabled = True
+                mountConnectCount = 1
+                Form1.TimerMount.Interval = 5000
+                Form1.TimerMount.Enabled = True
+            Catch ex As Exception
+                Form1.mountConnected = False
+                lblconnectScope.Text = "Not Connected"
+                Form1.SubRoutineName = "btnMountConnect"
+                Form1.ErrorMessage = ex.Message
+                Form1.WriteErrorLog()
+            End Try
+        Else
+            Form1.TimerMount.Enabled = False
+            Form1.mountConnected = False
+            Try
+                Form1.myScope.Connected = False
+            Catch ex As Exception
+                Form1.SubRoutineName = "btnMountConnect"
+                Form1.ErrorMessage = ex.Message
+                Form1.WriteErrorLog()
+            End Try
+            lblconnectScope.Text = "Not Connected"
+            btnMountConnect.Text = "Connect"
+            btnParkScope.Enabled = False
+            mountConnectCount = 0
+        End If
+    End Sub
+
+    Private Sub btnParkScope_Click(sender As Object, e As EventArgs) Handles btnParkScope.Click
+        Try
+            If Form1.mountConnected Then Form1.myScope.Park()
+        Catch ex As Exception
+            Form1.SubRoutineName = "btnParkScope"
+            Form1.ErrorMessage = ex.Message
+            Form1.WriteErrorLog()
+        End Try
     End Sub
 
 End Class

@@ -1,0 +1,43 @@
+Option Strict On
+Option Explicit On
+
+Namespace My.Resources
+
+    'Strongly typed access to the program's resources (My Project\Resources.resx).
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Private resourceCulture As Global.System.Globalization.CultureInfo
+
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("SkyAlertCommand.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set
+                resourceCulture = Value
+            End Set
+        End Property
+
+        'The alarm sound played by Form1's sound timers.
+        Friend ReadOnly Property ThruHoopC() As Global.System.IO.UnmanagedMemoryStream
+            Get
+                Return ResourceManager.GetStream("ThruHoopC", resourceCulture)
+            End Get
+        End Property
+    End Module
+End Namespace
