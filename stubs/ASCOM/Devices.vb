@@ -6,13 +6,14 @@
 ' ASCOM_STUB_FILE (no variable or no file: the defaults below), so a try can change the device
 ' while the program runs:
 '   travel=10          seconds the roof takes to open or close
-'   jammed=false       true: a moving roof never arrives
+'   jammed=false       true: the roof does not move when told to, so it never arrives
 '   parkclose=false    what Action("parkclose") answers (the roof's hard-contact close input)
 '   parkswitch=true    Dome.AtPark, the telescope's park safety switch (true = closed, parked)
 '   scopeparked=true   the mount's park state; a change in the file moves the mount
 '   firmware=9.0       what Action("firmware") answers
 '   driverversion=1.0  DriverVersion of both devices
 '   domeid=ASCOM.Stub.Dome, scopeid=ASCOM.Stub.Telescope   what Choose returns
+'   offline=false      true: the roof controller stops answering, as a lost driver does
 ' Each driver id is its own simulated device.
 Imports System.IO
 
@@ -78,11 +79,13 @@ Namespace ASCOM.DriverAccess
                 Return isConnected
             End Get
             Set(value As Boolean)
+                If value And Flag("offline", False) Then Throw New InvalidOperationException("Dome " & id & " does not answer")
                 isConnected = value
             End Set
         End Property
 
         Private Sub CheckConnected()
+            If Flag("offline", False) Then Throw New InvalidOperationException("Dome " & id & " does not answer")
             If Not isConnected Then Throw New InvalidOperationException("Dome " & id & " is not connected")
         End Sub
 
@@ -90,8 +93,7 @@ Namespace ASCOM.DriverAccess
             Get
                 CheckConnected()
                 SyncLock roof
-                    If roof.Moving AndAlso Not Flag("jammed", False) AndAlso
-                        (DateTime.Now - roof.Started).TotalSeconds >= Double.Parse(Read("travel", "10"), Globalization.CultureInfo.InvariantCulture) Then
+                    If roof.Moving AndAlso (DateTime.Now - roof.Started).TotalSeconds >= Double.Parse(Read("travel", "10"), Globalization.CultureInfo.InvariantCulture) Then
                         roof.State = roof.Target
                         roof.Moving = False
                     End If
@@ -102,6 +104,7 @@ Namespace ASCOM.DriverAccess
 
         Private Sub Move(target As DeviceInterface.ShutterState, motion As DeviceInterface.ShutterState)
             CheckConnected()
+            If Flag("jammed", False) Then Return
             SyncLock roof
                 If roof.State = target Then Return
                 roof.State = motion
