@@ -7,11 +7,11 @@ Partial Public Class Form2
     ''' resets the count to zero.
     ''' </summary>
     Public Sub PingCheck()
-        'ping google.com to obtain internet status, change color of dot
+        'ping the internet check host (www.google.com unless set) to obtain internet status, change color of dot
         Dim pingGoogle As Boolean
         Try
 
-            pingGoogle = My.Computer.Network.Ping("www.google.com")
+            pingGoogle = My.Computer.Network.Ping(My.Settings.PingHost)
             If pingGoogle = True Then
                 dotColor = Color.LimeGreen
                 pingCounter = 0

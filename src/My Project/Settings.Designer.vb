@@ -949,6 +949,16 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("www.google.com")>
+        Public Property PingHost() As String
+            Get
+                Return CType(Me("PingHost"), String)
+            End Get
+            Set
+                Me("PingHost") = Value
+            End Set
+        End Property
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
         Public Property backColor() As Global.System.Drawing.Color
             Get
