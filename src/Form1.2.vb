@@ -50,6 +50,11 @@ Partial Class Form1
             Form2.TimerSROroof.Interval = 10000
             Form2.TimerSROroof.Enabled = True
         End If
+        Try
+            Form15.DateTimePickerOpen.Value = My.Settings.OpenTime
+            Form15.DateTimePickerClose.Value = My.Settings.CloseTime
+        Catch ex As Exception
+        End Try
         If Form15.ckbxSchedule.Checked = True Or Form15.ckbxDuskDawn.Checked = True Then
             CalcSunset()
             Form15.UpdateDuskDawn()
@@ -344,7 +349,12 @@ Partial Class Form1
 
     Private Sub OpenDocument(path As String)
         Try
-            Process.Start(path)
+            Try
+                Process.Start(path)
+            Catch ex As System.ComponentModel.Win32Exception When Environment.OSVersion.Platform = PlatformID.Unix
+                ' Mono tries to run a document rather than open it; the desktop's opener opens it.
+                Process.Start("xdg-open", """" & path & """")
+            End Try
         Catch ex As Exception
             MessageBox.Show("Unable to open " & path & ": " & ex.Message, "SkyRoof", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

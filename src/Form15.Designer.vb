@@ -60,7 +60,6 @@ Partial Class Form15
         '
         Me.DateTimePickerOpen.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePickerOpen.ShowUpDown = True
-        Me.DateTimePickerOpen.Value = My.MySettings.Default.OpenTime
         Me.DateTimePickerOpen.Location = New System.Drawing.Point(110, 37)
         Me.DateTimePickerOpen.Name = "DateTimePickerOpen"
         Me.DateTimePickerOpen.Size = New System.Drawing.Size(100, 20)
@@ -79,7 +78,6 @@ Partial Class Form15
         '
         Me.DateTimePickerClose.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePickerClose.ShowUpDown = True
-        Me.DateTimePickerClose.Value = My.MySettings.Default.CloseTime
         Me.DateTimePickerClose.Location = New System.Drawing.Point(110, 63)
         Me.DateTimePickerClose.Name = "DateTimePickerClose"
         Me.DateTimePickerClose.Size = New System.Drawing.Size(100, 20)
