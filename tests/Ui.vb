@@ -9,11 +9,10 @@ Friend Module Ui
     Private uiThread As Thread
     Private host As Control
     Private dome As Integer
-    Public ReadOnly Scratch As String = Path.Combine(Path.GetTempPath(), "skyroof-tests-" & Process.GetCurrentProcess().Id)
+    Public ReadOnly Scratch As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "skyroof-tests-" & Process.GetCurrentProcess().Id)).FullName
 
     Private Sub Start()
         If uiThread IsNot Nothing Then Return
-        Directory.CreateDirectory(Scratch)
         Environment.SetEnvironmentVariable("ASCOM_STUB_FILE", Path.Combine(Scratch, "device.txt"))
         Dim ready As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
