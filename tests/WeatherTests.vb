@@ -156,4 +156,40 @@ Public Class WeatherTests
                 Assert.False(Main.TimerSound.Enabled)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AConditionThatStartsSendsAWeatherAlertAndSafeWeatherSendsTheAllClear()
+        StartWithOpenRoof(Sub()
+                              MySettings.Default.WindCheckBox = True
+                              MySettings.Default.WindSpeedLimit = 30
+                              MySettings.Default.WindNumericUpDn = 5
+                              MySettings.Default.SendSMS = True
+                              MySettings.Default.ckbxSendEmail = True
+                              MySettings.Default.walertmessage = True
+                              MySettings.Default.clearmsg = True
+                              MySettings.Default.Email = "observer@example.org"
+                              MySettings.Default.EmailPassword = "secret"
+                              MySettings.Default.SMTPHost = "127.0.0.1"
+                          End Sub)
+        Using alert As New SmtpListener()
+            Run(Sub()
+                    MyProject.Forms.Form4.TextBoxSmtpPort.Text = alert.Port.ToString()
+                    MyProject.Forms.Form4.CheckBoxSSL.Checked = False
+                End Sub)
+            Weather(wind:="45.0")
+            Assert.True(alert.Received.WaitOne(10000))
+            Assert.Contains(": Weather alert: wind above the limit", alert.Data)
+        End Using
+        Using allClear As New SmtpListener()
+            Run(Sub() MyProject.Forms.Form4.TextBoxSmtpPort.Text = allClear.Port.ToString())
+            Weather()
+            Assert.True(WaitFor(Function() Main.TimerSafeMessage.Enabled, 3))
+            Run(Sub()
+                    Assert.Equal(30 * 60000, Main.TimerSafeMessage.Interval)
+                    Main.TimerSafeMessage.Interval = 200
+                End Sub)
+            Assert.True(allClear.Received.WaitOne(10000))
+            Assert.Contains(": Weather conditions are safe", allClear.Data)
+        End Using
+    End Sub
 End Class
