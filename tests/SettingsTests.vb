@@ -179,4 +179,15 @@ Public Class SettingsTests
                 Assert.Equal(Main.version, about.lblVersion.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MotorTypeStoresTheAnswerAndTheUpdateCheckSaysThisCopyCannotUpdate()
+        StartProgram()
+        AnswerMessageBox(Sub() Main.MotorToolStripMenuItem.PerformClick(), "Yes")
+        Run(Sub() Assert.True(MySettings.Default.garagedoor))
+        AnswerMessageBox(Sub() Main.MotorToolStripMenuItem.PerformClick(), "No")
+        Run(Sub() Assert.False(MySettings.Default.garagedoor))
+        Dim message As String = AnswerMessageBox(Sub() Main.UpdateMenuItem.PerformClick(), "OK")
+        Assert.Contains("was not installed from the network", message)
+    End Sub
 End Class

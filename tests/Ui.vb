@@ -103,6 +103,39 @@ Friend Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Runs an action that shows a message box, answers it with the button of that text and
+    ''' returns the message it showed.
+    ''' </summary>
+    Public Function AnswerMessageBox(action As Action, answer As String) As String
+        Dim message As String = Nothing
+        Dim answering As New Thread(Sub()
+                                        For tries As Integer = 1 To 50
+                                            Thread.Sleep(100)
+                                            Dim shown As String = Run(Function()
+                                                                          For Each box As Form In System.Windows.Forms.Application.OpenForms
+                                                                              If box.GetType().Name.Contains("MessageBox") Then
+                                                                                  ' Mono's message box draws its text itself and keeps it in a field.
+                                                                                  Dim texts = box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                                                                      Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))).ToList()
+                                                                                  box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+                                                                                  Return String.Join(" ", texts)
+                                                                              End If
+                                                                          Next
+                                                                          Return Nothing
+                                                                      End Function)
+                                            If shown IsNot Nothing Then
+                                                message = shown
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub)
+        answering.Start()
+        Run(action)
+        answering.Join()
+        Return message
+    End Function
+
     Public Function ActivityLog() As String
         Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "gallavex", "SkyRoof", "skyroof_log.txt")
         Return If(File.Exists(log), File.ReadAllText(log), "")
