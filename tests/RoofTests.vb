@@ -1,5 +1,6 @@
 Imports SkyAlertCommand.My
 
+<Collection("Program")>
 Public Class RoofTests
     Private Shared Sub OpenTheRoof()
         Run(Sub() Main.btnOpen.PerformClick())

@@ -1,6 +1,7 @@
 Imports System.Net
 Imports SkyAlertCommand.My
 
+<Collection("Program")>
 Public Class ScheduleTests
     <Fact>
     Public Sub SunriseAndSunsetAtTheEquatorAreTwelveHoursAndSevenMinutesApartAroundSixAndEighteen()

@@ -1,5 +1,6 @@
 Imports SkyAlertCommand.My
 
+<Collection("Program")>
 Public Class SettingsTests
     ''' <summary>E-mail and SMS alerts switched on in the saved settings, as the program starts.</summary>
     Private Shared Sub StartWithAlerts()

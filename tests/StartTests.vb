@@ -1,5 +1,6 @@
 Imports SkyAlertCommand.My
 
+<Collection("Program")>
 Public Class StartTests
     <Fact>
     Public Sub StartReadsItsSettingsAndConnectsTheRoofWhenAutoConnectIsSaved()

@@ -28,6 +28,33 @@ Friend Module Ui
         ready.WaitOne()
     End Sub
 
+    ''' <summary>Disposes every form and ends the UI thread, so nothing is left for the finalizers.</summary>
+    Public Sub Shutdown()
+        If uiThread Is Nothing Then Return
+        host.BeginInvoke(New Action(Sub()
+                                        For Each open As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+                                            open.Dispose()
+                                        Next
+                                        Dim forms = MyProject.Forms
+                                        forms.Form1 = Nothing
+                                        forms.Form2 = Nothing
+                                        forms.Form3 = Nothing
+                                        forms.Form4 = Nothing
+                                        forms.Form5 = Nothing
+                                        forms.Form6 = Nothing
+                                        forms.Form9 = Nothing
+                                        forms.Form12 = Nothing
+                                        forms.Form14 = Nothing
+                                        forms.Form15 = Nothing
+                                        forms.Form16 = Nothing
+                                        forms.Form17 = Nothing
+                                        host.Dispose()
+                                        System.Windows.Forms.Application.ExitThread()
+                                    End Sub))
+        uiThread.Join(10000)
+        uiThread = Nothing
+    End Sub
+
     Public Sub Run(action As Action)
         Start()
         host.Invoke(action)
@@ -146,3 +173,17 @@ Friend Module Ui
         Return If(File.Exists(log), File.ReadAllText(log), "")
     End Function
 End Module
+
+''' <summary>All tests share the program's one UI thread, which ends after the last of them.</summary>
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramShutdown)
+End Class
+
+Public Class ProgramShutdown
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Shutdown()
+    End Sub
+End Class

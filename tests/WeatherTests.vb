@@ -1,5 +1,6 @@
 Imports SkyAlertCommand.My
 
+<Collection("Program")>
 Public Class WeatherTests
     Private Shared ReadOnly WeatherFile As String = Path.Combine(Scratch, "weather.txt")
 

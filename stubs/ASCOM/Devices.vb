@@ -231,12 +231,6 @@ Namespace ASCOM.DriverAccess
             End SyncLock
         End Sub
 
-        Public ReadOnly Property Description As String
-            Get
-                Return "Simulated telescope mount " & id
-            End Get
-        End Property
-
         Public ReadOnly Property DriverVersion As String
             Get
                 Return Read("driverversion", "1.0")

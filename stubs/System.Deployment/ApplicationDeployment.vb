@@ -26,12 +26,6 @@ Namespace System.Deployment.Application
             End Get
         End Property
 
-        Public ReadOnly Property CurrentVersion As System.Version
-            Get
-                Throw New InvalidDeploymentException("The program was not deployed with ClickOnce.")
-            End Get
-        End Property
-
         Public Function CheckForUpdate() As Boolean
             Throw New InvalidDeploymentException("The program was not deployed with ClickOnce.")
         End Function
