@@ -140,13 +140,7 @@ Partial Class Form1
         If domeConnected = False Then Return
         Dim parkCheck As Boolean = Form2.AtParkCheckbox.Checked Or Form2.CheckBoxAscomParked.Checked
         Try
-            Dim parked As Boolean = True
-            If Form2.CheckBoxAscomParked.Checked = True Then parked = mountConnected AndAlso myScope.AtPark
-            If Form2.AtParkCheckbox.Checked = True Then
-                CheckParkStatus()
-                parked = parked And ParkState
-            End If
-            If parked = False Then
+            If ScopeParked() = False Then
                 ' The roof waits for the scope: the mount is told to park once, and TimerScopePark
                 ' calls CloseRoof again each second until it is parked.
                 If requestClose = False Then
@@ -196,6 +190,30 @@ Partial Class Form1
     End Sub
 
     ''' <summary>
+    ''' True when every park check that Settings sets finds the scope parked: the mount's AtPark for
+    ''' the ASCOM box (a mount that is not connected or does not answer is not parked), the park
+    ''' safety switch for the switch box.
+    ''' </summary>
+    Function ScopeParked() As Boolean
+        Dim parked As Boolean = True
+        If Form2.CheckBoxAscomParked.Checked = True Then
+            Try
+                parked = mountConnected AndAlso myScope.AtPark
+            Catch ex As Exception
+                parked = False
+                SubRoutineName = "ScopeParked"
+                ErrorMessage = ex.Message
+                WriteErrorLog()
+            End Try
+        End If
+        If Form2.AtParkCheckbox.Checked = True Then
+            CheckParkStatus()
+            parked = parked And ParkState
+        End If
+        Return parked
+    End Function
+
+    ''' <summary>
     ''' ParkState is the telescope's park safety switch, wired to the roof controller.
     ''' </summary>
     Sub CheckParkStatus()
@@ -232,17 +250,7 @@ Partial Class Form1
             TimerParkCheck.Enabled = False
             Return
         End If
-        Dim parked As Boolean = True
-        Try
-            If Form2.CheckBoxAscomParked.Checked = True And mountConnected Then parked = myScope.AtPark
-        Catch ex As Exception
-            parked = False
-        End Try
-        If Form2.AtParkCheckbox.Checked = True Then
-            CheckParkStatus()
-            parked = parked And ParkState
-        End If
-        If parked = False Then
+        If ScopeParked() = False Then
             ' The scope left park while the roof was closing.
             TimerParkCheck.Enabled = False
             StopRoof()
