@@ -76,19 +76,25 @@ Partial Class Form1
     Sub WriteErrorLog()
         Try
             Dim path1 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_errorlog.txt"
-            ' Kept near 200 lines the same way as the activity log.
-            If My.Computer.FileSystem.FileExists(path1) Then
-                If IO.File.ReadAllLines(path1).Count >= 200 Then
-                    Dim lines As List(Of String) = IO.File.ReadAllLines(path1).ToList()
-                    lines.RemoveRange(0, 1)
-                    IO.File.WriteAllLines(path1, lines.ToArray())
-                End If
-            End If
+            TrimLog(path1)
             My.Computer.FileSystem.WriteAllText(path1, DateString & " " & DateTime.Now.ToString("hh:mm:ss tt") & ": " &
                 SubRoutineName & ": " & ErrorMessage & ControlChars.CrLf, True)
         Catch ex As Exception
             ' The error log must never raise an error of its own.
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Drops the oldest line of a log that has reached 200 lines, before the next line is appended.
+    ''' </summary>
+    Sub TrimLog(path1 As String)
+        If My.Computer.FileSystem.FileExists(path1) Then
+            Dim lines As List(Of String) = IO.File.ReadAllLines(path1).ToList()
+            If lines.Count >= 200 Then
+                lines.RemoveRange(0, 1)
+                IO.File.WriteAllLines(path1, lines.ToArray())
+            End If
+        End If
     End Sub
 #End Region
 

@@ -471,16 +471,9 @@ Partial Friend Class Form1
 
         Try
             path1 = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_log.txt"
-            If My.Computer.FileSystem.FileExists(path1) Then
-                Dim lineCount As Integer = File.ReadAllLines(path1).Count
-                ' Keeps the log near 200 lines by dropping the oldest line before each append. A
-                ' longer file loses only one line per write.
-                If lineCount >= 200 Then
-                    Dim lines As List(Of String) = File.ReadAllLines(path1).ToList()
-                    lines.RemoveRange(0, 1)
-                    File.WriteAllLines(path1, lines.ToArray())
-                End If
-            End If
+            ' Keeps the log near 200 lines by dropping the oldest line before each append. A
+            ' longer file loses only one line per write.
+            TrimLog(path1)
 
             Dim timeString As Date
             Dim currentTime As DateTime = DateTime.Now
