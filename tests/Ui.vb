@@ -35,19 +35,7 @@ Friend Module Ui
                                         For Each open As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
                                             open.Dispose()
                                         Next
-                                        Dim forms = MyProject.Forms
-                                        forms.Form1 = Nothing
-                                        forms.Form2 = Nothing
-                                        forms.Form3 = Nothing
-                                        forms.Form4 = Nothing
-                                        forms.Form5 = Nothing
-                                        forms.Form6 = Nothing
-                                        forms.Form9 = Nothing
-                                        forms.Form12 = Nothing
-                                        forms.Form14 = Nothing
-                                        forms.Form15 = Nothing
-                                        forms.Form16 = Nothing
-                                        forms.Form17 = Nothing
+                                        DiscardForms()
                                         host.Dispose()
                                         System.Windows.Forms.Application.ExitThread()
                                     End Sub))
@@ -88,26 +76,31 @@ Friend Module Ui
     Public Sub StartProgram(Optional beforeShow As Action = Nothing)
         Device("travel=1")
         Run(Sub()
-                Dim forms = MyProject.Forms
-                forms.Form1 = Nothing
-                forms.Form2 = Nothing
-                forms.Form3 = Nothing
-                forms.Form4 = Nothing
-                forms.Form5 = Nothing
-                forms.Form6 = Nothing
-                forms.Form9 = Nothing
-                forms.Form12 = Nothing
-                forms.Form14 = Nothing
-                forms.Form15 = Nothing
-                forms.Form16 = Nothing
-                forms.Form17 = Nothing
+                DiscardForms()
                 MySettings.Default.Reset()
                 dome = dome + 1
                 MySettings.Default.DomeDriver = "Test.Dome." & dome
                 MySettings.Default.MountDriver = "Test.Mount." & dome
                 If beforeShow IsNot Nothing Then beforeShow()
-                forms.Form1.Show()
+                MyProject.Forms.Form1.Show()
             End Sub)
+    End Sub
+
+    ''' <summary>Disposes the program's default form instances; the next use makes new ones.</summary>
+    Private Sub DiscardForms()
+        Dim forms = MyProject.Forms
+        forms.Form1 = Nothing
+        forms.Form2 = Nothing
+        forms.Form3 = Nothing
+        forms.Form4 = Nothing
+        forms.Form5 = Nothing
+        forms.Form6 = Nothing
+        forms.Form9 = Nothing
+        forms.Form12 = Nothing
+        forms.Form14 = Nothing
+        forms.Form15 = Nothing
+        forms.Form16 = Nothing
+        forms.Form17 = Nothing
     End Sub
 
     Public ReadOnly Property Main As SkyAlertCommand.Form1
