@@ -44,6 +44,9 @@ Partial Friend Class Form1
             ' count.
             If ddCheck < 10 Then
                 myDome.Connected = True
+                ' The driver answers again: the status poll resumes and the retries end.
+                domeConnected = True
+                TimerDriverCheck.Enabled = False
                 TimerArduino.Enabled = True
                 timerClarity.Enabled = True
             Else
@@ -116,6 +119,7 @@ Partial Friend Class Form1
             ' Reached only when the driver answered, so failures must be consecutive to reach the
             ' reconnect limit.
             driverCheckCount = 0
+            ddCheck = 0
         Catch ex As Exception
             SubRoutineName = "getRoofStatus"
             ErrorMessage = ex.Message
@@ -187,9 +191,8 @@ Partial Friend Class Form1
                 TimerRoofMotion.Enabled = False
                 lblMotion.Visible = False
                 motionAlertSent = False
-                TimerSound.Enabled = False
+                StopAlertSound()
                 Form2.internetFailure = False
-                soundCounter = 0
                 If TimerCalibrate.Enabled = True Then
                     TimerCalibrate.Stop()
                 End If
@@ -225,8 +228,7 @@ Partial Friend Class Form1
                 TimerRoofMotion.Enabled = False
                 lblMotion.Visible = False
                 motionAlertSent = False
-                TimerSound.Enabled = False
-                soundCounter = 0
+                StopAlertSound()
                 TimerTravel.Enabled = False
                 lblTravel.Width = 315
                 Form2.internetFailure = False
@@ -260,14 +262,12 @@ Partial Friend Class Form1
                 TimerDots.Enabled = False
                 lblStatus.Text = "Roof Closed"
                 requestClose = False
-                TimerSound.Enabled = False
                 Label_Alert.ForeColor = Color.MediumBlue
                 AlertLabelTimer.Enabled = False
                 openCircuit = False
                 TimerRoofMotion.Enabled = False
                 motionAlertSent = False
-                TimerSound.Enabled = False
-                soundCounter = 0
+                StopAlertSound()
                 lblMotion.Visible = False
                 btnStop.BackColor = Color.DarkGray
                 btnStop.ForeColor = Color.Silver
@@ -553,6 +553,7 @@ Partial Friend Class Form1
         ' failure alerts are enabled.
         If Not TimerRoofMotion.Enabled And Form2.failureCkbx.Checked = True Then
             Form14.Visible = True
+            soundCounter3 = 0
             TimerSkyRoofMotionAlert.Interval = 5000
             TimerSkyRoofMotionAlert.Enabled = True
             localUser = "SkyRoof"
@@ -578,10 +579,20 @@ Partial Friend Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Stops the alert sound and resets its count, unless a weather data failure or the sensor's
+    ''' alarm is pending: that sound stops at its window's OK or when fresh data comes.
+    ''' </summary>
+    Private Sub StopAlertSound()
+        If FileAgeAlertSent Or localAlert Then Return
+        TimerSound.Enabled = False
+        soundCounter = 0
+    End Sub
+
     Private Sub TimerSound_Tick(sender As Object, e As EventArgs) Handles TimerSound.Tick
         My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
         soundCounter = soundCounter + 1
-        ' Up to 20 plays; the open and closed states reset soundCounter.
+        ' Up to 20 plays; the open and closed states reset soundCounter through StopAlertSound.
         If soundCounter >= 20 Then
             TimerSound.Enabled = False
         End If

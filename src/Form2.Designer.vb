@@ -758,7 +758,6 @@ Partial Class Form2
         '
         Me.ckbxGraphic.AutoSize = True
         Me.ckbxGraphic.Checked = My.MySettings.Default.ckbxGraphic
-        Me.ckbxGraphic.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ckbxGraphic.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "ckbxGraphic", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ckbxGraphic.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ckbxGraphic.Location = New System.Drawing.Point(17, 19)
@@ -893,7 +892,6 @@ Partial Class Form2
         '
         Me.failureCkbx.AutoSize = True
         Me.failureCkbx.Checked = My.MySettings.Default._FailureCheckbox
-        Me.failureCkbx.CheckState = System.Windows.Forms.CheckState.Checked
         Me.failureCkbx.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "_FailureCheckbox", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.failureCkbx.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.failureCkbx.Location = New System.Drawing.Point(17, 215)
@@ -1006,7 +1004,6 @@ Partial Class Form2
         '
         Me.CheckBoxTooWet.AutoSize = True
         Me.CheckBoxTooWet.Checked = My.MySettings.Default.TooMoist
-        Me.CheckBoxTooWet.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBoxTooWet.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "TooMoist", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBoxTooWet.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckBoxTooWet.Location = New System.Drawing.Point(17, 163)
@@ -1093,7 +1090,6 @@ Partial Class Form2
         '
         Me.AtParkCheckbox.AutoSize = True
         Me.AtParkCheckbox.Checked = My.MySettings.Default.AtParkSafe
-        Me.AtParkCheckbox.CheckState = System.Windows.Forms.CheckState.Checked
         Me.AtParkCheckbox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "AtParkSafe", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.AtParkCheckbox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AtParkCheckbox.Location = New System.Drawing.Point(15, 34)
@@ -1109,7 +1105,6 @@ Partial Class Form2
         '
         Me.ckbxWeatherFile.AutoSize = True
         Me.ckbxWeatherFile.Checked = My.MySettings.Default.ReadWeatherFile
-        Me.ckbxWeatherFile.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ckbxWeatherFile.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "ReadWeatherFile", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ckbxWeatherFile.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ckbxWeatherFile.Location = New System.Drawing.Point(17, 110)

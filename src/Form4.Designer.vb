@@ -884,7 +884,6 @@ Partial Class Form4
         '
         Me.ckbxRoofMessage.AutoSize = True
         Me.ckbxRoofMessage.Checked = My.MySettings.Default.roofmsg
-        Me.ckbxRoofMessage.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ckbxRoofMessage.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "roofmsg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ckbxRoofMessage.Location = New System.Drawing.Point(15, 324)
         Me.ckbxRoofMessage.Name = "ckbxRoofMessage"
@@ -898,7 +897,6 @@ Partial Class Form4
         '
         Me.ckbkxAllClearMessage.AutoSize = True
         Me.ckbkxAllClearMessage.Checked = My.MySettings.Default.clearmsg
-        Me.ckbkxAllClearMessage.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ckbkxAllClearMessage.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "clearmsg", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ckbkxAllClearMessage.Location = New System.Drawing.Point(15, 301)
         Me.ckbkxAllClearMessage.Name = "ckbkxAllClearMessage"
@@ -912,7 +910,6 @@ Partial Class Form4
         '
         Me.ckbxWeatherMessage.AutoSize = True
         Me.ckbxWeatherMessage.Checked = My.MySettings.Default.walertmessage
-        Me.ckbxWeatherMessage.CheckState = System.Windows.Forms.CheckState.Checked
         Me.ckbxWeatherMessage.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "walertmessage", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.ckbxWeatherMessage.Location = New System.Drawing.Point(15, 278)
         Me.ckbxWeatherMessage.Name = "ckbxWeatherMessage"
@@ -1026,7 +1023,6 @@ Partial Class Form4
         '
         Me.CheckBoxSendEmail.AutoSize = True
         Me.CheckBoxSendEmail.Checked = My.MySettings.Default.ckbxSendEmail
-        Me.CheckBoxSendEmail.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBoxSendEmail.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "ckbxSendEmail", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBoxSendEmail.Location = New System.Drawing.Point(15, 35)
         Me.CheckBoxSendEmail.Name = "CheckBoxSendEmail"
@@ -1039,7 +1035,6 @@ Partial Class Form4
         '
         Me.CheckboxSendSMS.AutoSize = True
         Me.CheckboxSendSMS.Checked = My.MySettings.Default.CkbxSendSMS
-        Me.CheckboxSendSMS.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckboxSendSMS.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "CkbxSendSMS", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckboxSendSMS.Location = New System.Drawing.Point(15, 12)
         Me.CheckboxSendSMS.Name = "CheckboxSendSMS"
@@ -1052,7 +1047,6 @@ Partial Class Form4
         '
         Me.CheckBoxSSL.AutoSize = True
         Me.CheckBoxSSL.Checked = My.MySettings.Default.CkbxSSL
-        Me.CheckBoxSSL.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBoxSSL.DataBindings.Add(New System.Windows.Forms.Binding("Checked", My.MySettings.Default, "CkbxSSL", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.CheckBoxSSL.Location = New System.Drawing.Point(267, 164)
         Me.CheckBoxSSL.Name = "CheckBoxSSL"

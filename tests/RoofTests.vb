@@ -135,7 +135,19 @@ Public Class RoofTests
                 Assert.True(Main.TimerSkyRoofMotionAlert.Enabled)
                 MyProject.Forms.Form14.btnOK.PerformClick()
                 Assert.False(Main.TimerSkyRoofMotionAlert.Enabled)
+                ' The alarm runs its 20 plays through, then the roof jams again.
+                Main.TimerSkyRoofMotionAlert.Interval = 10
+                Main.TimerSkyRoofMotionAlert.Enabled = True
             End Sub)
+        Assert.True(WaitFor(Function() Not Main.TimerSkyRoofMotionAlert.Enabled, 3))
+        Run(Sub()
+                Main.btnOpen.PerformClick()
+                Main.TimerSkyRoofOpen.Interval = 500
+            End Sub)
+        Assert.True(WaitFor(Function() MyProject.Forms.Form14.Visible, 4))
+        Run(Sub() Main.TimerSkyRoofMotionAlert.Interval = 100)
+        Threading.Thread.Sleep(500)
+        Run(Sub() Assert.True(Main.TimerSkyRoofMotionAlert.Enabled))
     End Sub
 
     <Fact>
@@ -165,15 +177,31 @@ Public Class RoofTests
     End Sub
 
     <Fact>
+    Public Sub ADriverThatAnswersAgainDuringTheRetriesIsPolledAgainWithoutForm16()
+        StartProgram()
+        ConnectRoof()
+        Device("travel=1", "offline=true")
+        Assert.True(WaitFor(Function() Main.TimerDriverCheck.Enabled, 5))
+        Device("travel=1")
+        Run(Sub() Main.TimerDriverCheck.Interval = 100)
+        Assert.True(WaitFor(Function() Main.domeConnected, 3))
+        OpenTheRoof()
+        Run(Sub()
+                Assert.False(Main.TimerDriverCheck.Enabled)
+                Assert.False(MyProject.Forms.Form16.Visible)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AMountThatStopsAnsweringIsMarkedLost()
         StartProgram()
         Run(Sub()
                 Main.OptionsToolStripMenuItem.PerformClick()
                 Settings.btnMountConnect.PerformClick()
                 Assert.True(Main.mountConnected)
-                Main.myScope.Connected = False
                 Main.TimerMount.Interval = 100
             End Sub)
+        Device("travel=1", "mountoffline=true")
         Assert.True(WaitFor(Function() Not Main.mountConnected, 3))
         Run(Sub()
                 Assert.Equal("Not Connected", Settings.lblconnectScope.Text)

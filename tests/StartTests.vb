@@ -22,6 +22,34 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub CheckBoxesSavedUncheckedStartUncheckedBeforeTheirWindowIsShown()
+        StartProgram(Sub()
+                         With MySettings.Default
+                             .ckbxGraphic = False
+                             ._FailureCheckbox = False
+                             .TooMoist = False
+                             .AtParkSafe = False
+                             .ReadWeatherFile = False
+                             .roofmsg = False
+                             .clearmsg = False
+                             .walertmessage = False
+                             .ckbxSendEmail = False
+                             .CkbxSendSMS = False
+                             .CkbxSSL = False
+                         End With
+                     End Sub)
+        Run(Sub()
+                Dim alerts = MyProject.Forms.Form4
+                Assert.False(Settings.Visible Or alerts.Visible)
+                For Each box As CheckBox In {Settings.ckbxGraphic, Settings.failureCkbx, Settings.CheckBoxTooWet, Settings.AtParkCheckbox,
+                                             Settings.ckbxWeatherFile, alerts.ckbxRoofMessage, alerts.ckbkxAllClearMessage,
+                                             alerts.ckbxWeatherMessage, alerts.CheckBoxSendEmail, alerts.CheckboxSendSMS, alerts.CheckBoxSSL}
+                    Assert.False(box.Checked, box.Name)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AFailedConnectIsWrittenToTheErrorLogWhichKeepsTwoHundredLines()
         StartProgram()
         Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "gallavex", "SkyRoof", "skyroof_errorlog.txt")

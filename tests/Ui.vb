@@ -66,7 +66,10 @@ Friend Module Ui
     ''' <summary>Sets the simulated devices' knobs (key=value lines, see stubs/ASCOM).</summary>
     Public Sub Device(ParamArray knobs() As String)
         Start()
-        File.WriteAllLines(Path.Combine(Scratch, "device.txt"), knobs)
+        ' Shared for reading, as the stand-in reads the knobs on the UI thread at any moment.
+        Using writer As New StreamWriter(New FileStream(Path.Combine(Scratch, "device.txt"), FileMode.Create, FileAccess.Write, FileShare.ReadWrite))
+            writer.Write(String.Join(vbLf, knobs))
+        End Using
     End Sub
 
     ''' <summary>

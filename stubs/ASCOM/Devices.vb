@@ -14,6 +14,7 @@
 '   driverversion=1.0  DriverVersion of both devices
 '   domeid=ASCOM.Stub.Dome, scopeid=ASCOM.Stub.Telescope   what Choose returns
 '   offline=false      true: the roof controller stops answering, as a lost driver does
+'   mountoffline=false true: the mount stops answering; Telescope.Connected reads False
 ' Each driver id is its own simulated device.
 Imports System.IO
 
@@ -32,12 +33,16 @@ Namespace ASCOM.DriverAccess
         Function Read(key As String, defaultValue As String) As String
             Dim path As String = Environment.GetEnvironmentVariable("ASCOM_STUB_FILE")
             If String.IsNullOrEmpty(path) OrElse Not File.Exists(path) Then Return defaultValue
-            For Each line As String In File.ReadAllLines(path)
-                Dim eq As Integer = line.IndexOf("="c)
-                If eq > 0 AndAlso line.Substring(0, eq).Trim().ToLowerInvariant() = key Then
-                    Return line.Substring(eq + 1).Trim()
-                End If
-            Next
+            ' Shared for writing, so a try or a test can change the knobs while the program reads them.
+            Using reader As New StreamReader(New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+                Do While reader.Peek() >= 0
+                    Dim line As String = reader.ReadLine()
+                    Dim eq As Integer = line.IndexOf("="c)
+                    If eq > 0 AndAlso line.Substring(0, eq).Trim().ToLowerInvariant() = key Then
+                        Return line.Substring(eq + 1).Trim()
+                    End If
+                Loop
+            End Using
             Return defaultValue
         End Function
 
@@ -198,16 +203,17 @@ Namespace ASCOM.DriverAccess
 
         Public Property Connected As Boolean
             Get
-                Return isConnected
+                Return isConnected And Not Flag("mountoffline", False)
             End Get
             Set(value As Boolean)
+                If value And Flag("mountoffline", False) Then Throw New InvalidOperationException("Telescope " & id & " does not answer")
                 isConnected = value
             End Set
         End Property
 
         Public ReadOnly Property AtPark As Boolean
             Get
-                If Not isConnected Then Throw New InvalidOperationException("Telescope " & id & " is not connected")
+                If Not Connected Then Throw New InvalidOperationException("Telescope " & id & " is not connected")
                 SyncLock mount
                     Dim knob As Boolean = Flag("scopeparked", mount.LastKnob)
                     If knob <> mount.LastKnob Then
@@ -225,7 +231,7 @@ Namespace ASCOM.DriverAccess
         End Property
 
         Public Sub Park()
-            If Not isConnected Then Throw New InvalidOperationException("Telescope " & id & " is not connected")
+            If Not Connected Then Throw New InvalidOperationException("Telescope " & id & " is not connected")
             SyncLock mount
                 If Not mount.Parked AndAlso mount.ParkDue = DateTime.MaxValue Then mount.ParkDue = DateTime.Now.AddSeconds(1)
             End SyncLock
