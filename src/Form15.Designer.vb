@@ -33,6 +33,7 @@ Partial Class Form15
         Me.Label4 = New System.Windows.Forms.Label()
         Me.lblDawn = New System.Windows.Forms.Label()
         Me.btnOK = New System.Windows.Forms.Button()
+        Me.btnCoordinates = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'ckbxSchedule
@@ -138,6 +139,15 @@ Partial Class Form15
         Me.btnOK.Size = New System.Drawing.Size(75, 23)
         Me.btnOK.TabIndex = 10
         '
+        'btnCoordinates
+        '
+        Me.btnCoordinates.Text = "Coordinates..."
+        Me.btnCoordinates.UseVisualStyleBackColor = True
+        Me.btnCoordinates.Location = New System.Drawing.Point(12, 185)
+        Me.btnCoordinates.Name = "btnCoordinates"
+        Me.btnCoordinates.Size = New System.Drawing.Size(100, 23)
+        Me.btnCoordinates.TabIndex = 11
+        '
         'Form15
         '
         Me.AcceptButton = Me.btnOK
@@ -145,6 +155,7 @@ Partial Class Form15
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 220)
         Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.btnCoordinates)
         Me.Controls.Add(Me.lblDawn)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.lblDusk)
@@ -177,4 +188,5 @@ Partial Class Form15
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents lblDawn As System.Windows.Forms.Label
     Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents btnCoordinates As System.Windows.Forms.Button
 End Class

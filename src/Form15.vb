@@ -9,11 +9,12 @@ Public Class Form15
         lblDusk.Text = Form1.adjustedSunset.ToShortTimeString
         lblDawn.Text = Form1.adjustedSunrise.ToShortTimeString
         Dim openAt, closeAt As Date
-        If ckbxDuskDawn.Checked = True Then
+        ' Dusk/dawn needs a computed sunset (Form17's coordinates); until then nothing is scheduled.
+        If ckbxDuskDawn.Checked = True And Form1.adjustedSunset <> Date.MinValue Then
             openAt = Form1.adjustedSunset
             closeAt = Form1.adjustedSunrise
             Form1.lblAutoMode.Text = "Dusk"
-        ElseIf ckbxSchedule.Checked = True Then
+        ElseIf ckbxSchedule.Checked = True And ckbxDuskDawn.Checked = False Then
             openAt = DateTimePickerOpen.Value
             closeAt = DateTimePickerClose.Value
             Form1.lblAutoMode.Text = "Timer"
@@ -45,5 +46,10 @@ Public Class Form15
         UpdateDuskDawn()
         Form2.duskDawnState()
         Me.Visible = False
+    End Sub
+
+    Private Sub btnCoordinates_Click(sender As Object, e As EventArgs) Handles btnCoordinates.Click
+        Form17.Visible = True
+        Form17.BringToFront()
     End Sub
 End Class

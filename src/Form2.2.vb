@@ -333,9 +333,8 @@ Partial Public Class Form2
         If Not My.Settings.backColor.IsEmpty Then
             ColorDialog1.Color = My.Settings.backColor
         End If
-        ' The dialog result is not checked. Whatever Color holds afterwards is applied and saved,
-        ' including after Cancel.
-        ColorDialog1.ShowDialog()
+        ' The chosen colour is applied and saved only on OK; Cancel leaves the bar as it was.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
         Form1.mycolor = ColorDialog1.Color
         My.Settings.backColor = ColorDialog1.Color
         Form1.lblTravel.BackColor = Form1.mycolor

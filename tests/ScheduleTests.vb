@@ -76,6 +76,34 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub DuskAndDawnWithoutCoordinatesLeavesTheRoofUnscheduled()
+        StartProgram(Sub() MySettings.Default.DuskDawn = True)
+        Run(Sub()
+                Assert.Equal("None", Main.lblAutoMode.Text)
+                Assert.False(Main.TimerDuskOpen.Enabled Or Main.TimerDawnClose.Enabled Or Main.TimerDuskOpenOffset.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheScheduleWindowsButtonShowsTheCoordinatesWhoseSunsetOffsetMovesDusk()
+        StartProgram(Sub()
+                         MySettings.Default.DuskDawn = True
+                         MySettings.Default.tboxLat = "0"
+                         MySettings.Default.tbox_long = "0"
+                     End Sub)
+        Run(Sub()
+                Dim schedule = MyProject.Forms.Form15
+                Dim coordinates = MyProject.Forms.Form17
+                schedule.Visible = True
+                schedule.btnCoordinates.PerformClick()
+                Assert.True(coordinates.Visible)
+                coordinates.NmUpDnSunsetOffset.Value = 45
+                coordinates.btnOK.PerformClick()
+                Assert.Equal(Main.sunSet.AddMinutes(45).ToShortTimeString, schedule.lblDusk.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FetchFillsTheCoordinatesFromTheLocationServiceAndKeepsThemWhenNothingAnswers()
         Dim service As New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(ScheduleTests).Assembly.Location), "GeoLocation.exe") & """ 0 51.4779,-0.0015") With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
