@@ -56,7 +56,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub DuskAndDawnModeTakesTheAdjustedSunsetAndSunrise()
+    Public Sub DuskAndDawnModeTakesTheAdjustedSunsetAndSunriseAndTheScheduleWindowReachesTheOffsets()
         StartProgram(Sub()
                          MySettings.Default.DuskDawn = True
                          MySettings.Default.tboxLat = "0"
@@ -72,6 +72,15 @@ Public Class ScheduleTests
                 Assert.Equal(Main.adjustedSunrise.TimeOfDay, Main.dawnCloseTime.TimeOfDay)
                 Assert.InRange(Main.duskOpenTime, DateTime.Now, DateTime.Now.AddDays(1))
                 Assert.Equal(Main.adjustedSunset.ToShortTimeString, MyProject.Forms.Form15.lblDusk.Text)
+                ' Settings opens the schedule window, whose button opens the coordinates; a new offset there moves dusk.
+                Dim coordinates = MyProject.Forms.Form17
+                Main.OptionsToolStripMenuItem.PerformClick()
+                Settings.btnSetSchedule.PerformClick()
+                MyProject.Forms.Form15.btnCoordinates.PerformClick()
+                Assert.True(coordinates.Visible)
+                coordinates.NmUpDnSunsetOffset.Value = 45
+                coordinates.btnOK.PerformClick()
+                Assert.Equal(Main.sunSet.AddMinutes(45).ToShortTimeString, MyProject.Forms.Form15.lblDusk.Text)
             End Sub)
     End Sub
 
@@ -81,25 +90,6 @@ Public Class ScheduleTests
         Run(Sub()
                 Assert.Equal("None", Main.lblAutoMode.Text)
                 Assert.False(Main.TimerDuskOpen.Enabled Or Main.TimerDawnClose.Enabled Or Main.TimerDuskOpenOffset.Enabled)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub TheScheduleWindowsButtonShowsTheCoordinatesWhoseSunsetOffsetMovesDusk()
-        StartProgram(Sub()
-                         MySettings.Default.DuskDawn = True
-                         MySettings.Default.tboxLat = "0"
-                         MySettings.Default.tbox_long = "0"
-                     End Sub)
-        Run(Sub()
-                Dim schedule = MyProject.Forms.Form15
-                Dim coordinates = MyProject.Forms.Form17
-                schedule.Visible = True
-                schedule.btnCoordinates.PerformClick()
-                Assert.True(coordinates.Visible)
-                coordinates.NmUpDnSunsetOffset.Value = 45
-                coordinates.btnOK.PerformClick()
-                Assert.Equal(Main.sunSet.AddMinutes(45).ToShortTimeString, schedule.lblDusk.Text)
             End Sub)
     End Sub
 
