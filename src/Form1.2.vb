@@ -271,13 +271,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerParkAlert_Tick(sender As Object, e As EventArgs) Handles TimerParkAlert.Tick
-        If soundCounter4 < 21 Then
-            My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
-        End If
-        soundCounter4 = soundCounter4 + 1
-        If soundCounter4 >= 20 Then
-            TimerParkAlert.Enabled = False
-        End If
+        PlayAlarm(TimerParkAlert, soundCounter4)
     End Sub
 
     Private Sub TimerCloseCheck_Tick(sender As Object, e As EventArgs) Handles TimerCloseCheck.Tick
@@ -610,11 +604,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerAlertSound_Tick(sender As Object, e As EventArgs) Handles TimerAlertSound.Tick
-        My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
-        soundCounter2 = soundCounter2 + 1
-        If soundCounter2 >= 20 Then
-            TimerAlertSound.Enabled = False
-        End If
+        PlayAlarm(TimerAlertSound, soundCounter2)
     End Sub
 
     Private Sub TimerSafeMessage_Tick(sender As Object, e As EventArgs) Handles TimerSafeMessage.Tick

@@ -570,13 +570,7 @@ Partial Friend Class Form1
 
     Private Sub TimerSkyRoofMotionAlert_Tick(sender As Object, e As EventArgs) Handles TimerSkyRoofMotionAlert.Tick
         ' Plays on each 5 s tick until soundCounter3 reaches 20, about 100 seconds.
-        If soundCounter3 < 21 Then
-            My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
-        End If
-        soundCounter3 = soundCounter3 + 1
-        If soundCounter3 >= 20 Then
-            TimerSkyRoofMotionAlert.Enabled = False
-        End If
+        PlayAlarm(TimerSkyRoofMotionAlert, soundCounter3)
     End Sub
 
     ''' <summary>
@@ -590,11 +584,18 @@ Partial Friend Class Form1
     End Sub
 
     Private Sub TimerSound_Tick(sender As Object, e As EventArgs) Handles TimerSound.Tick
-        My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
-        soundCounter = soundCounter + 1
         ' Up to 20 plays; the open and closed states reset soundCounter through StopAlertSound.
-        If soundCounter >= 20 Then
-            TimerSound.Enabled = False
+        PlayAlarm(TimerSound, soundCounter)
+    End Sub
+
+    ''' <summary>
+    ''' Plays the alert sound for one tick of an alarm timer and stops that timer after 20 plays.
+    ''' </summary>
+    Private Sub PlayAlarm(alarm As System.Windows.Forms.Timer, ByRef plays As Integer)
+        My.Computer.Audio.Play(My.Resources.ThruHoopC, AudioPlayMode.Background)
+        plays = plays + 1
+        If plays >= 20 Then
+            alarm.Enabled = False
         End If
     End Sub
 
