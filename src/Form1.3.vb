@@ -44,8 +44,10 @@ Partial Friend Class Form1
             ' count.
             If ddCheck < 10 Then
                 myDome.Connected = True
-                ' The driver answers again: the status poll resumes and the retries end.
+                ' The driver answers again: the status poll resumes with a new failure count and the
+                ' retries end.
                 domeConnected = True
+                driverCheckCount = 0
                 TimerDriverCheck.Enabled = False
                 TimerArduino.Enabled = True
                 timerClarity.Enabled = True
@@ -522,6 +524,7 @@ Partial Friend Class Form1
         Catch ex As Exception
             SubRoutineName = "WriteLogMessage"
             ErrorMessage = ex.Message
+            WriteErrorLog()
         End Try
     End Sub
 
@@ -629,6 +632,12 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            ' A roof that does not answer leaves the close pending: it is logged and tried again
+            ' on the next tick, until the condition clears.
+            Timer_Wind.Enabled = True
+            SubRoutineName = "Timer_Wind"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -646,6 +655,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            Timer_Cloudy.Enabled = True
+            SubRoutineName = "Timer_Cloudy"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -663,6 +676,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            Timer_Temperature.Enabled = True
+            SubRoutineName = "Timer_Temperature"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -680,6 +697,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            Timer_Humidity.Enabled = True
+            SubRoutineName = "Timer_Humidity"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -697,6 +718,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            Timer_Rain.Enabled = True
+            SubRoutineName = "Timer_Rain"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -714,6 +739,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            TimerDaylight.Enabled = True
+            SubRoutineName = "TimerDaylight"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -731,6 +760,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            TimerDew.Enabled = True
+            SubRoutineName = "TimerDew"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub
@@ -750,6 +783,10 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
+            TimerBoltwood.Enabled = True
+            SubRoutineName = "TimerBoltwood"
+            ErrorMessage = ex.Message
+            WriteErrorLog()
             Return
         End Try
     End Sub

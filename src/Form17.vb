@@ -69,10 +69,11 @@ Public Class Form17
         Try
             Dim LatLonFromIP As LatLon = GetLatLonFromIP()
             ' On Nothing the text boxes keep their values, but sunset and dusk/dawn are still
-            ' recalculated.
+            ' recalculated. A service that cannot be reached raises the message below. The boxes
+            ' take a point for decimals, as Form1.CalcSunset reads them.
             If LatLonFromIP IsNot Nothing Then
-                tboxLat.Text = (LatLonFromIP.Latitud)
-                tboxLong.Text = (LatLonFromIP.Longitud)
+                tboxLat.Text = LatLonFromIP.Latitud.ToString(Globalization.CultureInfo.InvariantCulture)
+                tboxLong.Text = LatLonFromIP.Longitud.ToString(Globalization.CultureInfo.InvariantCulture)
 
             End If
             Form1.CalcSunset()
@@ -82,8 +83,8 @@ Public Class Form17
         End Try
     End Sub
     ''' <summary>
-    ''' Returns Nothing on any network or parse failure, or when no "loc" line holds two numbers, so
-    ''' callers must test for Nothing.
+    ''' Returns Nothing when no "loc" line holds two numbers, so callers must test for Nothing. A
+    ''' service that cannot be reached or read raises its error to the caller.
     ''' </summary>
     Private Function GetLatLonFromIP() As LatLon
         Dim myLatLonNullable As LatLon = Nothing
@@ -108,8 +109,9 @@ Public Class Form17
                                         Dim array = lx.Split(","c)
                                         If array.Length >= 2 Then
                                             Dim latitud, longitud As Double?
-                                            If Double.TryParse(array(0), Nothing) Then latitud = CDbl(array(0))
-                                            If Double.TryParse(array(1), Nothing) Then longitud = CDbl(array(1))
+                                            ' The service writes a point for decimals, whatever this machine's culture.
+                                            If Double.TryParse(array(0), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then latitud = Double.Parse(array(0), Globalization.CultureInfo.InvariantCulture)
+                                            If Double.TryParse(array(1), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then longitud = Double.Parse(array(1), Globalization.CultureInfo.InvariantCulture)
                                             If latitud IsNot Nothing AndAlso longitud IsNot Nothing Then
                                                 Dim okNew As LatLon = New LatLon()
 
@@ -130,7 +132,7 @@ Public Class Form17
                 End Using
             End Using
         Catch ex As Exception
-            myLatLonNullable = Nothing
+            Throw
         End Try
 
         Return myLatLonNullable

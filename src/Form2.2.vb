@@ -154,6 +154,10 @@ Partial Public Class Form2
         End If
     End Sub
     Public Sub Sendmessage()
+        ' Cleared first, so a port or sender address that raises before any Try below leaves the
+        ' send reported as failed.
+        messageSuccess = False
+        recipientFailed = False
         Dim MyMailClient As New System.Net.Mail.SmtpClient
         Dim cred As New System.Net.NetworkCredential(mailName, pw)
         MyMailClient.Credentials = cred
@@ -170,19 +174,18 @@ Partial Public Class Form2
             Try
                 If Form1.MailMessageOn Then
                     mailmessage.To.Add(mailName)
-                    ' MailAddressCollection.Add raises on a malformed address, which skips the
-                    ' rest of this block. The sender's own address is always the first e-mail
-                    ' recipient.
-                    If email1 <> "" Then mailmessage.To.Add(email1)
-                    If email2 <> "" Then mailmessage.To.Add(email2)
-                    If email3 <> "" Then mailmessage.To.Add(email3)
-                    If email4 <> "" Then mailmessage.To.Add(email4)
-                    If email5 <> "" Then mailmessage.To.Add(email5)
-                    If email6 <> "" Then mailmessage.To.Add(email6)
-                    If email7 <> "" Then mailmessage.To.Add(email7)
-                    If email8 <> "" Then mailmessage.To.Add(email8)
-                    If email9 <> "" Then mailmessage.To.Add(email9)
-                    If email10 <> "" Then mailmessage.To.Add(email10)
+                    ' AddRecipient leaves out a malformed address and goes on with the rest. The
+                    ' sender's own address is always the first e-mail recipient.
+                    If email1 <> "" Then AddRecipient(mailmessage, email1)
+                    If email2 <> "" Then AddRecipient(mailmessage, email2)
+                    If email3 <> "" Then AddRecipient(mailmessage, email3)
+                    If email4 <> "" Then AddRecipient(mailmessage, email4)
+                    If email5 <> "" Then AddRecipient(mailmessage, email5)
+                    If email6 <> "" Then AddRecipient(mailmessage, email6)
+                    If email7 <> "" Then AddRecipient(mailmessage, email7)
+                    If email8 <> "" Then AddRecipient(mailmessage, email8)
+                    If email9 <> "" Then AddRecipient(mailmessage, email9)
+                    If email10 <> "" Then AddRecipient(mailmessage, email10)
                     messageSuccess = True
                 End If
             Catch ex As Exception
@@ -192,17 +195,17 @@ Partial Public Class Form2
                 If Form1.SmsMessageOn Then
                     ' An SMS recipient is the phone number, an "@", then the carrier domain. Both
                     ' parts must be non-empty, or that phone is skipped.
-                    If CellCarrier0 <> "" And cellnumber0 <> "" Then mailmessage.To.Add(cellnumber0 & "@" & CellCarrier0)
-                    If CellCarrier1 <> "" And cellnumber1 <> "" Then mailmessage.To.Add(cellnumber1 & "@" & CellCarrier1)
-                    If CellCarrier2 <> "" And cellnumber2 <> "" Then mailmessage.To.Add(cellnumber2 & "@" & CellCarrier2)
-                    If CellCarrier3 <> "" And cellnumber3 <> "" Then mailmessage.To.Add(cellnumber3 & "@" & CellCarrier3)
-                    If CellCarrier4 <> "" And cellnumber4 <> "" Then mailmessage.To.Add(cellnumber4 & "@" & CellCarrier4)
-                    If CellCarrier5 <> "" And cellnumber5 <> "" Then mailmessage.To.Add(cellnumber5 & "@" & CellCarrier5)
-                    If CellCarrier6 <> "" And cellnumber6 <> "" Then mailmessage.To.Add(cellnumber6 & "@" & CellCarrier6)
-                    If CellCarrier7 <> "" And cellnumber7 <> "" Then mailmessage.To.Add(cellnumber7 & "@" & CellCarrier7)
-                    If CellCarrier8 <> "" And cellnumber8 <> "" Then mailmessage.To.Add(cellnumber8 & "@" & CellCarrier8)
-                    If CellCarrier9 <> "" And cellnumber9 <> "" Then mailmessage.To.Add(cellnumber9 & "@" & CellCarrier9)
-                    If CellCarrier10 <> "" And cellnumber10 <> "" Then mailmessage.To.Add(cellnumber10 & "@" & CellCarrier10)
+                    If CellCarrier0 <> "" And cellnumber0 <> "" Then AddRecipient(mailmessage, cellnumber0 & "@" & CellCarrier0)
+                    If CellCarrier1 <> "" And cellnumber1 <> "" Then AddRecipient(mailmessage, cellnumber1 & "@" & CellCarrier1)
+                    If CellCarrier2 <> "" And cellnumber2 <> "" Then AddRecipient(mailmessage, cellnumber2 & "@" & CellCarrier2)
+                    If CellCarrier3 <> "" And cellnumber3 <> "" Then AddRecipient(mailmessage, cellnumber3 & "@" & CellCarrier3)
+                    If CellCarrier4 <> "" And cellnumber4 <> "" Then AddRecipient(mailmessage, cellnumber4 & "@" & CellCarrier4)
+                    If CellCarrier5 <> "" And cellnumber5 <> "" Then AddRecipient(mailmessage, cellnumber5 & "@" & CellCarrier5)
+                    If CellCarrier6 <> "" And cellnumber6 <> "" Then AddRecipient(mailmessage, cellnumber6 & "@" & CellCarrier6)
+                    If CellCarrier7 <> "" And cellnumber7 <> "" Then AddRecipient(mailmessage, cellnumber7 & "@" & CellCarrier7)
+                    If CellCarrier8 <> "" And cellnumber8 <> "" Then AddRecipient(mailmessage, cellnumber8 & "@" & CellCarrier8)
+                    If CellCarrier9 <> "" And cellnumber9 <> "" Then AddRecipient(mailmessage, cellnumber9 & "@" & CellCarrier9)
+                    If CellCarrier10 <> "" And cellnumber10 <> "" Then AddRecipient(mailmessage, cellnumber10 & "@" & CellCarrier10)
                 End If
                 messageSuccess = True
             Catch ex As Exception
@@ -213,13 +216,26 @@ Partial Public Class Form2
                 mailmessage.Body = MessageString
                 MyMailClient.Send(mailmessage)
                 ' Each Try block overwrites messageSuccess in turn, so the value left after this
-                ' Send step is the one BackgroundWorker1_RunWorkerCompleted reads. A failure while
-                ' adding recipients only counts if Send also fails.
-                messageSuccess = True
+                ' Send step is the one BackgroundWorker1_RunWorkerCompleted reads. A recipient
+                ' left out as malformed makes the send count as failed, though the others have it.
+                messageSuccess = Not recipientFailed
             Catch ex As Exception
                 messageSuccess = False
             End Try
         End Using
+        MyMailClient.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Adds one recipient. A malformed address is left out and marks the send as failed, so the
+    ''' recipients after it still get the message.
+    ''' </summary>
+    Private Sub AddRecipient(mailmessage As System.Net.Mail.MailMessage, address As String)
+        Try
+            mailmessage.To.Add(address)
+        Catch ex As Exception
+            recipientFailed = True
+        End Try
     End Sub
     ''' <summary>
     ''' Test sends report through Form9. A failed live send shows a banner on Form1 and sets er11.

@@ -148,10 +148,10 @@ Partial Public Class Form2
     Private Sub TimerSROroof_Tick(sender As Object, e As EventArgs) Handles TimerSROroof.Tick
         'write the roof file, every 10 sec
         If My.Settings.SROpath_ = "" Then
+            ' The timer stops before the dialogs, and choosing a file in the dialog restarts it.
+            TimerSROroof.Enabled = False
             MessageBox.Show("Choose a path to save the SRO roof file.", "SkyRoof", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             OpenSROsfd()
-            ' The timer stops here, and choosing a file in the dialog restarts it.
-            TimerSROroof.Enabled = False
             Exit Sub
         End If
 
@@ -172,8 +172,9 @@ Partial Public Class Form2
     Public Sub writeSROfile()
 
         Try
-            ' "hh" is the 12-hour clock with "tt" for AM/PM, so 19:05:09 is written as 07:05:09PM.
-            Dim updated As String = DateTime.Now.ToString("yyyy-MM-dd hh:mm:sstt")
+            ' "hh" is the 12-hour clock with "tt" for AM/PM, so 19:05:09 is written as 07:05:09PM,
+            ' whatever this machine's culture.
+            Dim updated As String = DateTime.Now.ToString("yyyy-MM-dd hh:mm:sstt", Globalization.CultureInfo.InvariantCulture)
             ' False overwrites the file, so it only ever holds the latest status line.
             Dim sw As New System.IO.StreamWriter(SROpath, False)
             With sw

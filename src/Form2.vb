@@ -209,6 +209,7 @@ Partial Public Class Form2
     ''' when the next one starts, unless it is reset first.
     ''' </summary>
     Public Shared messageSuccess As Boolean
+    Private Shared recipientFailed As Boolean
 
     ''' <summary>
     ''' Color is a structure, so these fields are never Nothing. An unset one holds Color.Empty,

@@ -94,7 +94,7 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub FetchFillsTheCoordinatesFromTheLocationServiceAndKeepsThemWhenNothingAnswers()
+    Public Sub FetchFillsTheCoordinatesFromTheLocationServiceAndSaysSoWhenNothingAnswers()
         Dim service As New ProcessStartInfo("mono", """" & Path.Combine(Path.GetDirectoryName(GetType(ScheduleTests).Assembly.Location), "GeoLocation.exe") & """ 0 51.4779,-0.0015") With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
         Using geo As Process = Process.Start(service)
@@ -104,19 +104,27 @@ Public Class ScheduleTests
                 StartProgram()
                 WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
                 Run(Sub()
-                        Dim coordinates = MyProject.Forms.Form17
-                        coordinates.Visible = True
-                        coordinates.btnFetch.PerformClick()
-                        Assert.Equal("51.4779", coordinates.tboxLat.Text)
-                        Assert.Equal("-0.0015", coordinates.tboxLong.Text)
-                        Assert.Equal(51.4779, Main.latitude)
+                        ' On a machine that writes a comma for decimals, as the service never does.
+                        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                        Try
+                            Dim coordinates = MyProject.Forms.Form17
+                            coordinates.Visible = True
+                            coordinates.btnFetch.PerformClick()
+                            Assert.Equal("51.4779", coordinates.tboxLat.Text)
+                            Assert.Equal("-0.0015", coordinates.tboxLong.Text)
+                            Assert.Equal(51.4779, Main.latitude)
+                        Finally
+                            Threading.Thread.CurrentThread.CurrentCulture = culture
+                        End Try
                     End Sub)
                 geo.Kill()
                 geo.WaitForExit()
+                Run(Sub() MyProject.Forms.Form17.tboxLat.Text = "40.5")
+                Dim message As String = AnswerMessageBox(Sub() MyProject.Forms.Form17.btnFetch.PerformClick(), "OK")
+                Assert.Contains("Unable to retrieve coordinates", message)
                 Run(Sub()
                         Dim coordinates = MyProject.Forms.Form17
-                        coordinates.tboxLat.Text = "40.5"
-                        coordinates.btnFetch.PerformClick()
                         Assert.Equal("40.5", coordinates.tboxLat.Text)
                         Assert.Equal("-0.0015", coordinates.tboxLong.Text)
                     End Sub)

@@ -38,10 +38,17 @@ Public Class SettingsTests
             Assert.Contains("Test message from SkyRoof.", smtp.Data)
         End Using
         Assert.True(WaitFor(Function() MyProject.Forms.Form9.lblMessage.Text = "Message sent successfully.", 5))
+        ' An e-mail-only test with a port that is not a number fails before anything is sent, after a send that went.
+        Run(Sub()
+                MyProject.Forms.Form4.CheckboxSendSMS.Checked = False
+                MyProject.Forms.Form4.TextBoxSmtpPort.Text = "smtp"
+                MyProject.Forms.Form4.Button1.PerformClick()
+            End Sub)
+        Assert.True(WaitFor(Function() MyProject.Forms.Form9.lblMessage.Text = "Message failed. Check settings and try again.", 5))
     End Sub
 
     <Fact>
-    Public Sub AMalformedCopyAddressDropsTheCopiesAfterItButTheMessageStillGoes()
+    Public Sub AMalformedCopyAddressIsLeftOutTheOthersGetTheMessageAndTheSendSaysItFailed()
         StartWithAlerts()
         Using smtp As New SmtpListener()
             Run(Sub()
@@ -49,8 +56,9 @@ Public Class SettingsTests
                     MyProject.Forms.Form4.Button1.PerformClick()
                 End Sub)
             Assert.True(smtp.Received.WaitOne(10000))
-            Assert.Equal({"observer@example.org", "5551234567@vtext.com"}, smtp.Recipients.ToArray())
+            Assert.Equal({"observer@example.org", "second@example.org", "5551234567@vtext.com"}, smtp.Recipients.ToArray())
         End Using
+        Assert.True(WaitFor(Function() MyProject.Forms.Form9.lblMessage.Text = "Message failed. Check settings and try again.", 5))
     End Sub
 
     <Fact>
@@ -94,6 +102,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub TheRoofFileSaysOpenOrClosedAndAnUnwritableFileIsReported()
         Dim roofFile As String = Path.Combine(Scratch, "RoofStatusFile.txt")
+        Dim closedLine As String = "^\?\?\?\d{4}-\d\d-\d\d \d\d:\d\d:\d\d[AP]M Roof Status: CLOSED\r?\n$"
         StartProgram(Sub()
                          MySettings.Default.SROchecked = True
                          MySettings.Default.SROpath_ = roofFile
@@ -101,7 +110,15 @@ Public Class SettingsTests
         ConnectRoof()
         Run(Sub() Settings.TimerSROroof.Interval = 200)
         Assert.True(WaitFor(Function() File.Exists(roofFile) AndAlso File.ReadAllText(roofFile).Contains("CLOSED"), 5))
-        Assert.Matches("^\?\?\?\d{4}-\d\d-\d\d \d\d:\d\d:\d\d[AP]M Roof Status: CLOSED\r?\n$", File.ReadAllText(roofFile))
+        Assert.Matches(closedLine, File.ReadAllText(roofFile))
+        ' A machine with other AM/PM signs writes the same line.
+        Run(Sub()
+                Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Settings.writeSROfile()
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Sub)
+        Assert.Matches(closedLine, File.ReadAllText(roofFile))
         Run(Sub() Main.btnOpen.PerformClick())
         Assert.True(WaitFor(Function() File.ReadAllText(roofFile).Contains("Roof Status: OPEN"), 6))
         Run(Sub() Settings.SROpath = Path.Combine(Scratch, "no such folder", "RoofStatusFile.txt"))

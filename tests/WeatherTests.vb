@@ -106,6 +106,12 @@ Public Class WeatherTests
                               MySettings.Default.wxokckbx = True
                           End Sub)
         Weather(wind:="45.0")
+        ' The roof does not answer when the close is due: the error is logged and the close tried again.
+        Assert.True(WaitFor(Function() Main.Timer_Wind.Enabled, 3))
+        Device("travel=1", "offline=true")
+        Run(Sub() Main.Timer_Wind.Interval = 50)
+        Assert.True(WaitFor(Function() ErrorLog().Contains("Timer_Wind: Dome "), 2))
+        Device("travel=1")
         Assert.True(WaitFor(Function() Main.LblClosed.Text = "Closed", 6))
         Assert.Contains("SkyRoof closed roof due to excessive wind " & vbCrLf, ActivityLog())
         Run(Sub()
