@@ -613,6 +613,17 @@ Partial Friend Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' A roof that does not answer leaves a weather close pending: the error is logged and the
+    ''' close timer started again, so the close is tried on its next tick until the condition clears.
+    ''' </summary>
+    Private Sub RetryWeatherClose(closeTimer As System.Windows.Forms.Timer, timerName As String, ex As Exception)
+        closeTimer.Enabled = True
+        SubRoutineName = timerName
+        ErrorMessage = ex.Message
+        WriteErrorLog()
+    End Sub
+
     Private Sub Timer_Wind_Tick(sender As Object, e As EventArgs) Handles Timer_Wind.Tick
         ' One-shot: a weather timer closes the roof at most once per enable, and only if the roof
         ' is not already closed.
@@ -632,12 +643,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            ' A roof that does not answer leaves the close pending: it is logged and tried again
-            ' on the next tick, until the condition clears.
-            Timer_Wind.Enabled = True
-            SubRoutineName = "Timer_Wind"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(Timer_Wind, "Timer_Wind", ex)
             Return
         End Try
     End Sub
@@ -655,10 +661,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            Timer_Cloudy.Enabled = True
-            SubRoutineName = "Timer_Cloudy"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(Timer_Cloudy, "Timer_Cloudy", ex)
             Return
         End Try
     End Sub
@@ -676,10 +679,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            Timer_Temperature.Enabled = True
-            SubRoutineName = "Timer_Temperature"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(Timer_Temperature, "Timer_Temperature", ex)
             Return
         End Try
     End Sub
@@ -697,10 +697,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            Timer_Humidity.Enabled = True
-            SubRoutineName = "Timer_Humidity"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(Timer_Humidity, "Timer_Humidity", ex)
             Return
         End Try
     End Sub
@@ -718,10 +715,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            Timer_Rain.Enabled = True
-            SubRoutineName = "Timer_Rain"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(Timer_Rain, "Timer_Rain", ex)
             Return
         End Try
     End Sub
@@ -739,10 +733,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            TimerDaylight.Enabled = True
-            SubRoutineName = "TimerDaylight"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(TimerDaylight, "TimerDaylight", ex)
             Return
         End Try
     End Sub
@@ -760,10 +751,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            TimerDew.Enabled = True
-            SubRoutineName = "TimerDew"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(TimerDew, "TimerDew", ex)
             Return
         End Try
     End Sub
@@ -783,10 +771,7 @@ Partial Friend Class Form1
                 End If
             End If
         Catch ex As Exception
-            TimerBoltwood.Enabled = True
-            SubRoutineName = "TimerBoltwood"
-            ErrorMessage = ex.Message
-            WriteErrorLog()
+            RetryWeatherClose(TimerBoltwood, "TimerBoltwood", ex)
             Return
         End Try
     End Sub
