@@ -75,9 +75,9 @@ Partial Class Form1
 
     Sub WriteErrorLog()
         Try
-            Dim path1 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_errorlog.txt"
-            TrimLog(path1)
-            My.Computer.FileSystem.WriteAllText(path1, DateString & " " & DateTime.Now.ToString("hh:mm:ss tt") & ": " &
+            Dim logPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_errorlog.txt"
+            TrimLog(logPath)
+            My.Computer.FileSystem.WriteAllText(logPath, DateString & " " & DateTime.Now.ToString("hh:mm:ss tt") & ": " &
                 SubRoutineName & ": " & ErrorMessage & ControlChars.CrLf, True)
         Catch ex As Exception
             ' The error log must never raise an error of its own.
@@ -87,12 +87,12 @@ Partial Class Form1
     ''' <summary>
     ''' Drops the oldest line of a log that has reached 200 lines, before the next line is appended.
     ''' </summary>
-    Sub TrimLog(path1 As String)
-        If My.Computer.FileSystem.FileExists(path1) Then
-            Dim lines As List(Of String) = IO.File.ReadAllLines(path1).ToList()
+    Sub TrimLog(logPath As String)
+        If My.Computer.FileSystem.FileExists(logPath) Then
+            Dim lines As List(Of String) = IO.File.ReadAllLines(logPath).ToList()
             If lines.Count >= 200 Then
                 lines.RemoveRange(0, 1)
-                IO.File.WriteAllLines(path1, lines.ToArray())
+                IO.File.WriteAllLines(logPath, lines.ToArray())
             End If
         End If
     End Sub

@@ -76,28 +76,28 @@ Partial Friend Class Form1
 
     Sub getRoofStatus()
         'Get SkyRoof firmware version (if connected)
-        Dim DomeVersionCheck As Integer = 1
-        Dim SkyRoofMinVers As String = "1.3"
-        Dim arduinoMinVers As String = "6.0"
+        Dim pointIndex As Integer = 1
+        Dim skyRoofVersion As String = "1.3"
+        Dim arduinoVersion As String = "6.0"
         Try
             If Not DomeDriverVersion = "" Then
-                DomeVersionCheck = DomeDriverVersion.IndexOf(".")
+                pointIndex = DomeDriverVersion.IndexOf(".")
                 ' Keeps one digit after the first point, so a driver version of "1.75g" becomes
                 ' "1.7" and then 1.7 once the "g" is dropped; with no point, IndexOf gives -1 and
                 ' only the first character is kept.
-                SkyRoofMinVers = DomeDriverVersion.Substring(0, DomeVersionCheck + 2)
-                If SkyRoofMinVers.Contains("g") Then SkyRoofMinVers = SkyRoofMinVers.Replace("g", "")
+                skyRoofVersion = DomeDriverVersion.Substring(0, pointIndex + 2)
+                If skyRoofVersion.Contains("g") Then skyRoofVersion = skyRoofVersion.Replace("g", "")
             End If
             If Not Form2.firmVers = "" Then
-                arduinoMinVers = Form2.firmVers
-                If arduinoMinVers.Contains("g") Then arduinoMinVers = arduinoMinVers.Replace("g", "")
+                arduinoVersion = Form2.firmVers
+                If arduinoVersion.Contains("g") Then arduinoVersion = arduinoVersion.Replace("g", "")
             End If
             ' Hard-contact close runs only for a SkyRoof driver of at least 1.7 with firmware of
             ' at least 9, and only while the previous poll saw the roof open (0) or stopped (4). A
             ' non-numeric version makes CDbl throw, which counts as a failed poll.
-            If domeDriverName.Contains("SkyRoof") And CDbl(SkyRoofMinVers) >= 1.7 And
+            If domeDriverName.Contains("SkyRoof") And CDbl(skyRoofVersion) >= 1.7 And
                 parkcloseflip = False And (roofPosition = 0 Or roofPosition = 4) And
-                CDbl(arduinoMinVers) >= 9 Then
+                CDbl(arduinoVersion) >= 9 Then
                 If myDome.Action("parkclose", "").Contains("true") Then
                     ' Set before closing so the close fires once; it is cleared only when the roof
                     ' reports closed.
@@ -105,11 +105,9 @@ Partial Friend Class Form1
                     CloseRoof()
                     localUser = "SkyRoof"
                     originator = "SkyRoof closed roof due to hard contact closure "
-                    Dim timeString22 As Date
-                    Dim currentTime2 As DateTime = DateTime.Now
-                    timeString22 = (currentTime2.ToString("hh:mm:ss tt"))
+                    Dim timeString As Date = DateTime.Now.ToString("hh:mm:ss tt")
                     ' Sent straight as a text message; this close is not written to the log file.
-                    Form2.MessageString = DateString & " " & timeString22 & ": " & "SkyRoof closed roof due to hard contact closure "
+                    Form2.MessageString = DateString & " " & timeString & ": " & "SkyRoof closed roof due to hard contact closure "
                     Form2.TextMessage()
                 End If
             End If
@@ -469,17 +467,15 @@ Partial Friend Class Form1
     End Sub
 
     Sub WriteLogMessage()
-        Dim path1 As String
+        Dim logPath As String
 
         Try
-            path1 = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_log.txt"
+            logPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\gallavex\SkyRoof\skyroof_log.txt"
             ' Keeps the log near 200 lines by dropping the oldest line before each append. A
             ' longer file loses only one line per write.
-            TrimLog(path1)
+            TrimLog(logPath)
 
-            Dim timeString As Date
-            Dim currentTime As DateTime = DateTime.Now
-            timeString = (currentTime.ToString("hh:mm:ss tt"))
+            Dim timeString As Date = DateTime.Now.ToString("hh:mm:ss tt")
 
             ' A manual move by the user or another client cancels the weather-close state and any
             ' pending reopen.
@@ -502,7 +498,7 @@ Partial Friend Class Form1
             End If
             logMessage = DateString & " " & timeString & ": " &
                 originator & alertCondition & ControlChars.CrLf
-            My.Computer.FileSystem.WriteAllText(path1, logMessage, True)
+            My.Computer.FileSystem.WriteAllText(logPath, logMessage, True)
 
             'Send the same message via text
             If Form2.CheckBoxSMS.Checked = True And Form4.ckbxRoofMessage.Checked = True Then
