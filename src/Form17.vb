@@ -98,27 +98,25 @@ Public Class Form17
 
                         Dim linea As String
                         Dim posicionSeparador As Integer
-                        Dim lx As String
+                        Dim loc As String
                         Do While oStreamReader.Peek() >= 0
                             linea = oStreamReader.ReadLine().Trim()
                             If linea.StartsWith("""loc") Then
                                 posicionSeparador = linea.IndexOf(":"c)
                                 If posicionSeparador >= 0 Then
-                                    lx = linea.Substring(posicionSeparador + 1).Replace("""", "").Trim()
-                                    If lx.Contains(",") Then
-                                        Dim array = lx.Split(","c)
-                                        If array.Length >= 2 Then
+                                    loc = linea.Substring(posicionSeparador + 1).Replace("""", "").Trim()
+                                    If loc.Contains(",") Then
+                                        Dim parts = loc.Split(","c)
+                                        If parts.Length >= 2 Then
                                             Dim latitud, longitud As Double?
                                             ' The service writes a point for decimals, whatever this machine's culture.
-                                            If Double.TryParse(array(0), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then latitud = Double.Parse(array(0), Globalization.CultureInfo.InvariantCulture)
-                                            If Double.TryParse(array(1), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then longitud = Double.Parse(array(1), Globalization.CultureInfo.InvariantCulture)
+                                            If Double.TryParse(parts(0), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then latitud = Double.Parse(parts(0), Globalization.CultureInfo.InvariantCulture)
+                                            If Double.TryParse(parts(1), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing) Then longitud = Double.Parse(parts(1), Globalization.CultureInfo.InvariantCulture)
                                             If latitud IsNot Nothing AndAlso longitud IsNot Nothing Then
-                                                Dim okNew As LatLon = New LatLon()
+                                                myLatLonNullable = New LatLon()
 
-                                                okNew.Latitud = CType(latitud, Double)
-                                                okNew.Longitud = CType(longitud, Double)
-
-                                                myLatLonNullable = okNew
+                                                myLatLonNullable.Latitud = latitud
+                                                myLatLonNullable.Longitud = longitud
                                             End If
                                         End If
                                     End If

@@ -8,11 +8,11 @@ Partial Public Class Form2
     ''' </summary>
     Public Sub PingCheck()
         'ping the internet check host (www.google.com unless set) to obtain internet status, change color of dot
-        Dim pingGoogle As Boolean
+        Dim pingSucceeded As Boolean
         Try
 
-            pingGoogle = My.Computer.Network.Ping(My.Settings.PingHost)
-            If pingGoogle = True Then
+            pingSucceeded = My.Computer.Network.Ping(My.Settings.PingHost)
+            If pingSucceeded = True Then
                 dotColor = Color.LimeGreen
                 pingCounter = 0
             Else

@@ -10,7 +10,6 @@ Public Class Form4
         '----The email address must contain an "@" and the user must enter a valid password
         'and the user must enter a valid host name (has a . ). If they have checked send SMS then they must enter a valid 
         'port number and valid cell phone number.
-        Dim rightnow As Date
         If TextBoxEmail.Text.Contains("@") = False Or TextBoxEmail.Text = "" Then
             MessageBox.Show("Please enter a valid email address.", "SkyRoof")
             Exit Sub
@@ -37,10 +36,9 @@ Public Class Form4
             End If
         End If
 
-        rightnow = Date.Now
         ' The formatted time is parsed back into a Date, so the prefix uses the Date's default
         ' string form, not the "hh:mm:ss tt" pattern.
-        Dim tm As Date = rightnow.ToString("hh:mm:ss tt")
+        Dim tm As Date = Date.Now.ToString("hh:mm:ss tt")
 
         Form2.MessageString = tm & ": Test message from SkyRoof."
         ' Set before TextMessage is called so the flag is already true while that call runs.
