@@ -1,6 +1,7 @@
 Imports System.IO.Ports
 Imports System.Threading
 Imports ASCOM.DriverAccess
+Imports ASCOM.DeviceInterface
 Imports System.Deployment.Application
 Imports System.Threading.Thread
 Imports System.Runtime
@@ -252,7 +253,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerParkCheck_Tick(sender As Object, e As EventArgs) Handles TimerParkCheck.Tick
-        If roofClosing = False Or roofPosition = 1 Then
+        If roofClosing = False Or roofPosition = ShutterState.shutterClosed Then
             TimerParkCheck.Enabled = False
             Return
         End If
@@ -275,7 +276,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerCloseCheck_Tick(sender As Object, e As EventArgs) Handles TimerCloseCheck.Tick
-        If wxClosedRoof And roofPosition <> 1 Then
+        If wxClosedRoof And roofPosition <> ShutterState.shutterClosed Then
             localUser = "SkyRoof"
             CloseRoof()
         Else
@@ -309,8 +310,8 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerTravel_Tick(sender As Object, e As EventArgs) Handles TimerTravel.Tick
-        If roofPosition = 2 And lblTravel.Width < 315 Then lblTravel.Width = lblTravel.Width + 1
-        If roofPosition = 3 And lblTravel.Width > 0 Then lblTravel.Width = lblTravel.Width - 1
+        If roofPosition = ShutterState.shutterOpening And lblTravel.Width < 315 Then lblTravel.Width = lblTravel.Width + 1
+        If roofPosition = ShutterState.shutterClosing And lblTravel.Width > 0 Then lblTravel.Width = lblTravel.Width - 1
     End Sub
 
     Private Sub TimerCalibrate_Tick(sender As Object, e As EventArgs) Handles TimerCalibrate.Tick
@@ -668,7 +669,7 @@ Partial Class Form1
 
     Private Sub TimerDuskOpen_Tick(sender As Object, e As EventArgs) Handles TimerDuskOpen.Tick
         If DateTime.Now < duskOpenTime Then Return
-        If domeConnected And roofPosition = 1 And Safe Then
+        If domeConnected And roofPosition = ShutterState.shutterClosed And Safe Then
             localUser = "SkyRoof"
             originator = "SkyRoof opened roof "
             alertCondition = "on schedule "
@@ -681,7 +682,7 @@ Partial Class Form1
 
     Private Sub TimerDawnClose_Tick(sender As Object, e As EventArgs) Handles TimerDawnClose.Tick
         If DateTime.Now < dawnCloseTime Then Return
-        If domeConnected And roofPosition <> 1 Then
+        If domeConnected And roofPosition <> ShutterState.shutterClosed Then
             localUser = "SkyRoof"
             originator = "SkyRoof closed roof "
             alertCondition = "on schedule "
@@ -692,7 +693,7 @@ Partial Class Form1
     End Sub
 
     Private Sub TimerDuskOpenOffset_Tick(sender As Object, e As EventArgs) Handles TimerDuskOpenOffset.Tick
-        If roofPosition = 1 And duskOpenTime > DateTime.Now Then
+        If roofPosition = ShutterState.shutterClosed And duskOpenTime > DateTime.Now Then
             lblCountdown.Text = "Roof opens in " & (duskOpenTime - DateTime.Now).ToString("hh\:mm\:ss")
             lblCountdown.Visible = True
         Else

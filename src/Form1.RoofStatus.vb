@@ -93,10 +93,10 @@ Partial Friend Class Form1
                 If arduinoVersion.Contains("g") Then arduinoVersion = arduinoVersion.Replace("g", "")
             End If
             ' Hard-contact close runs only for a SkyRoof driver of at least 1.7 with firmware of
-            ' at least 9, and only while the previous poll saw the roof open (0) or stopped (4). A
+            ' at least 9, and only while the previous poll saw the roof open or stopped. A
             ' non-numeric version makes CDbl throw, which counts as a failed poll.
             If domeDriverName.Contains("SkyRoof") And CDbl(skyRoofVersion) >= 1.7 And
-                parkcloseflip = False And (roofPosition = 0 Or roofPosition = 4) And
+                parkcloseflip = False And (roofPosition = ShutterState.shutterOpen Or roofPosition = ShutterState.shutterError) And
                 CDbl(arduinoVersion) >= 9 Then
                 If myDome.Action("parkclose", "").Contains("true") Then
                     ' Set before closing so the close fires once; it is cleared only when the roof
@@ -168,7 +168,7 @@ Partial Friend Class Form1
 
             'Handle all the different permutations of roof position and at park status
             'Make sure you keep at the start of the If block so it is set first
-            If roofPosition = 0 And Form2.AtParkCheckbox.Checked Then
+            If roofPosition = ShutterState.shutterOpen And Form2.AtParkCheckbox.Checked Then
                 LblOpen.Text = "Open"
                 LblOpen.BackColor = Color.Lime
                 LblOpen.BorderStyle = BorderStyle.FixedSingle
@@ -209,7 +209,7 @@ Partial Friend Class Form1
                 TimerSkyRoofOpen.Enabled = False
             End If
 
-            If roofPosition = 0 And Not Form2.AtParkCheckbox.Checked Then
+            If roofPosition = ShutterState.shutterOpen And Not Form2.AtParkCheckbox.Checked Then
                 LblOpen.Text = "Open"
                 LblOpen.BackColor = Color.Lime
                 LblOpen.BorderStyle = BorderStyle.FixedSingle
@@ -248,7 +248,7 @@ Partial Friend Class Form1
             'Possible scenarios; closed button changes to a Open button and grays out
             '/Closed button changes to Closing then Closed (Don't need an OPEN button to grey out)
             'Closed and Scope Parked
-            If roofPosition = 1 Then
+            If roofPosition = ShutterState.shutterClosed Then
                 LblOpen.Text = ""
                 LblOpen.BackColor = Color.Transparent
                 LblOpen.BorderStyle = BorderStyle.None
@@ -279,7 +279,7 @@ Partial Friend Class Form1
                 ' Re-arms the hard-contact close for the next time the roof is open.
                 parkcloseflip = False
             End If
-            If roofPosition = 2 And openCircuit = False Then
+            If roofPosition = ShutterState.shutterOpening And openCircuit = False Then
                 ' While the user started a close, the display shows Closing even though the driver
                 ' reports opening, so the label follows the user's command.
                 If roofClosing And localUser = "User" Then
@@ -341,7 +341,7 @@ Partial Friend Class Form1
                 closeMessageSent = False
             End If
 
-            If roofPosition = 3 Then
+            If roofPosition = ShutterState.shutterClosing Then
                 ' While the user started an open, the display shows Opening even though the driver
                 ' reports closing.
                 If roofOpening And localUser = "User" Then
@@ -391,7 +391,7 @@ Partial Friend Class Form1
                 openMessageSent = False
                 openCircuit = False
             End If
-            If roofPosition = 4 Then
+            If roofPosition = ShutterState.shutterError Then
                 LblOpen.Text = "Stopped"
                 LblOpen.BackColor = Color.Red
                 LblOpen.BorderStyle = BorderStyle.FixedSingle

@@ -155,11 +155,11 @@ Partial Public Class Form2
             Exit Sub
         End If
 
-        ' Any roofPosition other than 0 or 1 leaves RoofWord at its last value.
-        If Form1.roofPosition = 1 Then
+        ' Any roofPosition other than open or closed leaves RoofWord at its last value.
+        If Form1.roofPosition = ASCOM.DeviceInterface.ShutterState.shutterClosed Then
             RoofWord = "CLOSED"
         End If
-        If Form1.roofPosition = 0 Then
+        If Form1.roofPosition = ASCOM.DeviceInterface.ShutterState.shutterOpen Then
             RoofWord = "OPEN"
         End If
         'Flash rfColor
